@@ -1,0 +1,66 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+
+    Friend WithEvents Txt_Annag_RUSLE As System.Windows.Forms.TextBox
+    Friend WithEvents ChkBx_AnnAG_RUS As System.Windows.Forms.CheckBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As GroupBox
+    Public WithEvents Rbtn_Omit_Any_RUSLE As RadioButton
+    Public WithEvents Rbtn_Omit_All_RUSLE As RadioButton
+    Public WithEvents Txt_Dur_RUSLE As TextBox
+    Public WithEvents Lbl_Units_Dur_RUSLE As Label
+    Friend WithEvents Chk_DUR_RUSLE As CheckBox
+    Public WithEvents Txt_Intens_RUSLE As TextBox
+    Public WithEvents Lbl_units_intens_RUSLE As Label
+    Friend WithEvents Chk_Intens_RUSLE As CheckBox
+    Friend WithEvents Chk_Prec_RUSLE As CheckBox
+    Friend WithEvents Grp_Omit_Opts As GroupBox
+    Public WithEvents Rbtn_ANY As RadioButton
+    Public WithEvents Rbtn_ALL As RadioButton
+    Friend WithEvents Chk_Omit_Dur_Other As CheckBox
+    Public WithEvents Lbl_Dur_Other As Label
+    Friend WithEvents Txt_Dur_Other As TextBox
+    Friend WithEvents Chk_Omit_Intens_Other As CheckBox
+    Friend WithEvents Txt_Intens_Other As TextBox
+    Friend WithEvents Chk_Omit_Prec_Other As CheckBox
+    Public WithEvents Lbl_Intens_Other As Label
+    Public WithEvents Cmd_lst_Missing As Button
+    Friend WithEvents GrpBx_RUSLE_Gaps As GroupBox
+    Public WithEvents Btn_Save_Missing As Button
+    Public WithEvents Grp_RUSLE_Missing As GroupBox
+    Friend WithEvents RUSLE_day_end As DateTimePicker
+    Friend WithEvents RUSLE_day_start As DateTimePicker
+    Public WithEvents cmdAddRUSLEperiod As Button
+    Public WithEvents cmd_rem_rusle_days As Button
+    Public WithEvents Lst_RUSLE_Missing As ListBox
+    Public WithEvents Label30 As Label
+    Public WithEvents Label31 As Label
+    Public WithEvents Label32 As Label
+    Public WithEvents Btn_Imp_RUSLE_Missing As Button
+    Public WithEvents Btn_Clr_RUSLE_Missing As Button
+    Friend WithEvents SaveFileDialog1 As SaveFileDialog
+    Public WithEvents Cmd_Save_Current As Button
+    Friend WithEvents Grp_Other_Intens_Btns As GroupBox
+    Friend WithEvents GroupBox10 As GroupBox
+    Friend WithEvents Rbtn_RUSLE_60 As RadioButton
+    Friend WithEvents Rbtn_RUSLE_30 As RadioButton
+    Friend WithEvents Rbtn_RUSLE_15 As RadioButton
+    Friend WithEvents Rbtn_RUSLE_5 As RadioButton
+    Friend WithEvents Rbtn_Other_60 As RadioButton
+    Friend WithEvents Rbtn_Other_30 As RadioButton
+    Friend WithEvents Rbtn_Other_20 As RadioButton
+    Friend WithEvents Rbtn_Other_15 As RadioButton
+    Friend WithEvents Rbtn_Other_10 As RadioButton
+    Friend WithEvents Rbtn_Other_5 As RadioButton
+    Friend WithEvents Txt_Clim_Sta_desc As TextBox
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Btn_Select_Clim_Sta As Button
+    Friend WithEvents Txt_Clim_Sta_File As TextBox
+    Friend WithEvents Chk_Clim_Sta_AGNPS As CheckBox
+    Friend WithEvents Label34 As Label
+    Friend WithEvents Rbtn_RUSLE_10 As RadioButton
+    Friend WithEvents ChkBxSWATGapOn As CheckBox
+    Public WithEvents Label35 As Label
+End Class
