@@ -196,8 +196,8 @@ Partial Module Subs
     ''' </summary>
     Sub fix_int_calc()
 
-        Dim prec As Prec_recs
-        prec = New Prec_recs
+        Dim prec As LineofData
+        prec = New LineofData
         frmMain.FixInt_Box.Visible = False
 
         Dim IntStartDate As Date

@@ -77,6 +77,17 @@ Partial Friend Class frmMain
 
         End If
 
+        Read_Gauge_File()
+
+    End Sub
+
+    ''' <summary>
+    ''' Rereads RIST.GAUGE into FileTypeData and the Input gauge list, selecting the default gauge.
+    ''' </summary>
+    Private Sub Read_Gauge_File()
+        Dim i, fn As Integer
+        Dim FileTypeRec As iniTypes.FileType
+
         'open and read the RIST.GAUGE file
         fn = FreeFile()
         ' The list is rebuilt from the file whether or not the deletion was confirmed.
