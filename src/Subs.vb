@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Module Subs
-    Private mycult As System.Globalization.CultureInfo
+    Private mycult As New System.Globalization.CultureInfo("en-US")
 
 
     Function minutes_diff(ByRef StartTime As Object, ByRef EndTime As Object) As Object
