@@ -194,9 +194,9 @@ Write_RUSLE_Output1:
                     If StormsToInclude = 1 Then
                         If Rusle_omit_opts = 1 Then
                             ' Same omit rules as the text table, applied to the CSV rows.
-                            If StormData(i).precip < Storm_Threshold_RUSLE And StormData(i).duration < Dur_Threshold_RUSLE And MaxIntensity(i, 2).intensity < Intens_Threshold_RUSLE Then GoTo Write_RUSLE_output2
+                            If StormData(i).precip < Storm_Threshold_RUSLE And StormData(i).duration < Dur_Threshold_RUSLE And MaxIntensity(i, RUSLE_Intens_int).intensity < Intens_Threshold_RUSLE Then GoTo Write_RUSLE_output2
                         ElseIf Rusle_omit_opts = 2 Then
-                            If StormData(i).precip < Storm_Threshold_RUSLE Or StormData(i).duration < Dur_Threshold_RUSLE Or MaxIntensity(i, 2).intensity < Intens_Threshold_RUSLE Then GoTo Write_RUSLE_output2
+                            If StormData(i).precip < Storm_Threshold_RUSLE Or StormData(i).duration < Dur_Threshold_RUSLE Or MaxIntensity(i, RUSLE_Intens_int).intensity < Intens_Threshold_RUSLE Then GoTo Write_RUSLE_output2
                         End If
                     End If
                     k = RUSLE2_Storm_String_Metric(StormData(i), i, MaxIntensity, EI30, Energy)

@@ -24,9 +24,9 @@ Module Helpers
 
     ''' <summary>
     ''' Clicks the button and returns the text of every message box it opens, each answered by
-    ''' the button whose text is answer.
+    ''' the button whose text is answer; a file dialog it opens is given the file pick.
     ''' </summary>
-    Function Press(ByVal b As Button, Optional ByVal answer As String = "OK") As List(Of String)
+    Function Press(ByVal b As Button, Optional ByVal answer As String = "OK", Optional ByVal pick As String = "") As List(Of String)
         Dim said As New List(Of String)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
@@ -36,6 +36,9 @@ Module Helpers
                                        For Each c As Control In m.Controls
                                            If c.Text = answer Then CType(c, Button).PerformClick()
                                        Next
+                                   ElseIf m.GetType().Name = "DialogForm" Then
+                                       m.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = pick
+                                       m.Controls.OfType(Of Button).First(Function(c) c.Text = "Open").PerformClick()
                                    End If
                                Next
                            End Sub

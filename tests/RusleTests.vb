@@ -9,15 +9,19 @@ Public Class RusleTests
         "7,4,2001,16,0,0,0.50", "7,4,2001,16,20,0,0.25", "7,4,2001,17,0,0,0.05"}
 
     ''' <summary>
-    ''' Ticks only the given models, names the input, and returns the RUSLE output file's path.
+    ''' Loads the form afresh, names the input and ticks the given models, each with a new output
+    ''' file, as a user does; returns the RUSLE output file's path.
     ''' </summary>
     Public Shared Function SetUp(ByVal input() As String, ByVal ParamArray models() As Integer) As String
+        Restart()
         Dim f = MainForm()
         f.txtFileDirName.Text = TempFile(input)
-        f._chkOutputFormat_0.Checked = False : f._chkOutputFormat_1.Checked = False : f._chkOutputFormat_2.Checked = False
-        f._chkOutputFormat_3.Checked = False : f._chkOutputFormat_4.Checked = False
+        f.TabControl1.SelectedTab = f.TabPage2
         For Each m In models
-            CType(f.fraOutputOptions.Controls("_chkOutputFormat_" & m), CheckBox).Checked = True
+            Dim tick = CType(f.fraOutputOptions.Controls("_chkOutputFormat_" & m), CheckBox)
+            tick.Focus()
+            tick.Checked = True
+            f.cboOutputUnits.Focus()
             f.fraOutputOptions.Controls("_txtOutputFile_" & m).Text = Path.GetTempFileName()
         Next
         Return f._txtOutputFile_0.Text
