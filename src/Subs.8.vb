@@ -42,9 +42,9 @@ Partial Module Subs
             End If
         End If
 
-        ' If the first record falls after the start date, the start date is replaced, so padding
+        ' If the start date falls after the first record, the start date is replaced, so padding
         ' only runs when the start option or first-record option asks for it.
-        If DateDiff(DateInterval.Day, SWAT_StartDate, prev_date) > 0 Then
+        If DateDiff(DateInterval.Day, SWAT_StartDate, prev_date) < 0 Then
             If FirstRec_opt = 0 Then
                 SWAT_StartDate = prev_date
             Else

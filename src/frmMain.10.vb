@@ -92,4 +92,85 @@ Partial Friend Class frmMain
     End Sub
 #End Region
 
+#Region "WEPP, SWAT and AnnAGNPS Options"
+    Private Sub _cmdOutputOptions_1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _cmdOutputOptions_1.Click
+        WEPP_Box.Visible = True
+    End Sub
+
+    Private Sub cmd_WEPP_OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_WEPP_OK.Click
+        If RadioButton2.Checked Then WEPPBkptOption = 1 Else WEPPBkptOption = 0
+        WEPP_Box.Visible = False
+    End Sub
+
+    Private Sub _cmdOutputOptions_3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _cmdOutputOptions_3.Click
+        SWAT_Box.Visible = True
+    End Sub
+
+    Private Sub cmdAddPeriod_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAddPeriod.Click
+        Dim day As Date = DateTimePicker2.Value.Date
+        Do While day <= DateTimePicker3.Value.Date
+            lstMissingDays.Items.Add(day.ToString("MM/dd/yyyy", mycult))
+            day = day.AddDays(1)
+        Loop
+    End Sub
+
+    Private Sub cmdRemoveDays_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRemoveDays.Click
+        Dim i As Integer
+        For i = lstMissingDays.SelectedIndices.Count - 1 To 0 Step -1
+            lstMissingDays.Items.RemoveAt(lstMissingDays.SelectedIndices(i))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Hands the panel to SWAT_DailyPrecip: the start day, the listed missing days and gap detection.
+    ''' </summary>
+    Private Sub cmd_SWAT_OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_SWAT_OK.Click
+        Dim q As Integer
+        If _optStartDay_1.Checked Then
+            SWAT_StartOption = 1
+            SWAT_StartDate = DateTimePicker1.Value.Date
+        Else
+            SWAT_StartOption = 0
+        End If
+        NumMissing = lstMissingDays.Items.Count
+        ReDim SWAT_MissingDates(NumMissing)
+        For q = 1 To NumMissing
+            SWAT_MissingDates(q) = Date.Parse(lstMissingDays.Items(q - 1).ToString, mycult)
+        Next
+        If ChkBxSWATGapOn.Checked Then SWAT_Gaps_On = 1 Else SWAT_Gaps_On = 0
+        SWAT_Box.Visible = False
+    End Sub
+
+    Private Sub _cmdOutputOptions_4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _cmdOutputOptions_4.Click
+        AGNPS_Box.Visible = True
+    End Sub
+
+    Private Sub cmd_AnnAGNPS_OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_AnnAGNPS_OK.Click
+        AGNPS_Box.Visible = False
+    End Sub
+
+    Private Sub Chk_Clim_Sta_AGNPS_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Chk_Clim_Sta_AGNPS.CheckedChanged
+        If Chk_Clim_Sta_AGNPS.Checked Then Annag_Clim_Station = 1 Else Annag_Clim_Station = 0
+    End Sub
+
+    Private Sub Btn_Select_Clim_Sta_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Btn_Select_Clim_Sta.Click
+        OpenFileDialog1.Title = "Select a climate station file"
+        OpenFileDialog1.FileName = ""
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Txt_Clim_Sta_File.Text = OpenFileDialog1.FileName
+        Clim_Station_File = Txt_Clim_Sta_File.Text
+    End Sub
+
+    Private Sub Txt_Clim_Sta_File_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt_Clim_Sta_File.Leave
+        Clim_Station_File = Trim(Txt_Clim_Sta_File.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The description goes into a CSV cell, so its commas become semicolons.
+    ''' </summary>
+    Private Sub Txt_Clim_Sta_desc_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt_Clim_Sta_desc.Leave
+        clim_station_desc = chk_chars(Trim(Txt_Clim_Sta_desc.Text))
+    End Sub
+#End Region
+
 End Class

@@ -41,7 +41,7 @@ Partial Friend Class frmMain
         Me._StatusBar1_Panel1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ProgressBar1.ForeColor = System.Drawing.Color.Red
         Me.ProgressBar1.Location = New System.Drawing.Point(702, 41)
-        Me.ProgressBar1.Maximum = 150
+        Me.ProgressBar1.Maximum = 252
         Me.ProgressBar1.Name = "ProgressBar1"
         Me.ProgressBar1.Size = New System.Drawing.Size(163, 13)
         Me.ProgressBar1.TabIndex = 15

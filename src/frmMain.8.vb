@@ -363,7 +363,7 @@ Partial Friend Class frmMain
 		
 		StatusBar1.Text = "Processing data in " & InputFileName
 		Me.Refresh()
-		If _chkOutputFormat_0.CheckState = 1 Or _chkOutputFormat_2.CheckState = 1 Or _chkOutputFormat_3.CheckState = 1 Or _chkOutputFormat_4.CheckState = 1 And OtherOutput <> 2 Then Get_RUSLE_Storm_Data(InputFileName, A_sims)
+		If _chkOutputFormat_0.CheckState = 1 Or _chkOutputFormat_1.CheckState = 1 Or _chkOutputFormat_2.CheckState = 1 Or _chkOutputFormat_3.CheckState = 1 Or _chkOutputFormat_4.CheckState = 1 Then Get_RUSLE_Storm_Data(InputFileName, A_sims)
 		If DataError Then GoTo Write_Storms_for_Minutes
 		' Each selected model owns 120 / Models units of the bar, and the status text divides by
 		' 1.2 to show a percentage. With two models a share is 60 units, so this 20% step adds 12
