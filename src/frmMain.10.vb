@@ -173,4 +173,40 @@ Partial Friend Class frmMain
     End Sub
 #End Region
 
+#Region "Other Options"
+    Private Sub _cmdOutputOptions_2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _cmdOutputOptions_2.Click
+        Other_Box.Visible = True
+    End Sub
+
+    Private Sub cmd_other_OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_other_OK.Click
+        Other_Box.Visible = False
+    End Sub
+
+    Private Sub Chk_Strm_Min_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Chk_Strm_Min.CheckedChanged
+        Lbl_min_file.Enabled = Chk_Strm_Min.Checked
+        Txt_Strm_Min_File.Enabled = Chk_Strm_Min.Checked
+        cmd_choose_strm_min.Enabled = Chk_Strm_Min.Checked
+    End Sub
+
+    Private Sub cmd_choose_strm_min_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_choose_strm_min.Click
+        OpenFileDialog1.Title = "Select a minute-by-minute storm precipitation file"
+        OpenFileDialog1.FileName = ""
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then Txt_Strm_Min_File.Text = OpenFileDialog1.FileName
+    End Sub
+
+    ''' <summary>
+    ''' Writes the fixed-interval totals from the first record's time or from the time specified.
+    ''' </summary>
+    Private Sub cmd_FixInt_OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_FixInt_OK.Click
+        If _opt_FixInt_IntStart_1.Checked Then
+            FixedIntStartDate = DateTimePicker5.Value.Date + DateTimePicker6.Value.TimeOfDay
+        Else
+            FixedIntStartDate = Rec_Period(0)
+        End If
+        fix_int_calc()
+        write_fixed_int()
+        MsgBox("Fixed interval precipitation totals are written to " & _txtOutputFile_2.Text & ".", MsgBoxStyle.OkOnly, "RIST")
+    End Sub
+#End Region
+
 End Class
