@@ -150,6 +150,8 @@ Partial Friend Class frmMain
             cboInputFileType.Items.Add(FileTypeData(i, 1))
         Next
 
+        ' A default gauge that has been deleted gives way to the first.
+        If DefFileType < 1 Or DefFileType > NumFileTypes Then DefFileType = 1
         cboInputFileType.SelectedIndex = (DefFileType - 1)
 
     End Sub
@@ -180,60 +182,17 @@ Partial Friend Class frmMain
                 txt_ExG_Min_cols.Text = FileTypeRec.Minute_cols
                 txt_ExG_Second_cols.Text = FileTypeRec.Second_cols
                 txt_ExG_Gauge_cols.Text = FileTypeRec.Gauge_cols
-                '7/23/02 fix for missing input field names when fixed column files are selected
-                txt_ExG_Month_cols.Visible = True
-                txt_ExG_Day_cols.Visible = True
-                txt_ExG_Year_cols.Visible = True
-                txt_ExG_Hour_cols.Visible = True
-                txt_ExG_Min_cols.Visible = True
-                txt_ExG_Second_cols.Visible = True
-                txt_ExG_Gauge_cols.Visible = True
-                lbl_ExG_Heading.Text = "Enter the beginning column and number of columns for each of the parameters listed below."
-                lbl_ExG_BegCol.Text = "Beginning column"
-                Lbl_ExG_numcols.Visible = True
-                ListView1.Items.Clear()
-                '7/23/02 hide free format window stuff when fixed column files selected
-                ListView1.Visible = False
-                Label6.Visible = False
-                Label7.Visible = False
-                Chk_Colon_2.Visible = False
-                Chk_Colon_Flag2.Visible = False
-                Chk_Comma_2.Visible = False
-                Chk_Comma_Flag2.Visible = False
-                Chk_Other_2.Visible = False
-                Chk_Other_Flag2.Visible = False
-                Chk_Semicolon_2.Visible = False
-                Chk_Semicolon_Flag2.Visible = False
-                Chk_Slash_2.Visible = False
-                Chk_Slash_Flag2.Visible = False
-                Chk_Space_2.Visible = False
-                Chk_Space_Flag2.Visible = False
-                Chk_Tab_2.Visible = False
-                Chk_Tab_Flag2.Visible = False
-                Txt_Other_2.Visible = False
-                Label11.Visible = False
-                Txt_Asc_2.Visible = False
-                txt_ExG_PreviewPane.Text = ""
-                txt_ExG_PreviewPane.Visible = True
+                RadioButton5_Click(RadioButton5, New System.EventArgs())
 
             Case 1  'free format
 
                 RadioButton6.Checked = True
-                txt_ExG_Month_cols.Text = ""
-                txt_ExG_Day_cols.Text = ""
-                txt_ExG_Year_cols.Text = ""
-                txt_ExG_Hour_cols.Text = ""
-                txt_ExG_Min_cols.Text = ""
-                txt_ExG_Second_cols.Text = ""
-                txt_ExG_Gauge_cols.Text = ""
-                txt_ExG_Month_cols.Visible = False
-                txt_ExG_Day_cols.Visible = False
-                txt_ExG_Year_cols.Visible = False
-                txt_ExG_Hour_cols.Visible = False
-                txt_ExG_Min_cols.Visible = False
-                txt_ExG_Second_cols.Visible = False
-                txt_ExG_Gauge_cols.Visible = False
-                Lbl_ExG_numcols.Visible = False
+                RadioButton6_Click(RadioButton6, New System.EventArgs())
+                ' Only the stored delimiters are ticked, so none stays ticked from another gauge.
+                For Each delim_box As CheckBox In {Chk_Comma_2, Chk_Space_2, Chk_Tab_2, Chk_Colon_2, Chk_Semicolon_2, Chk_Slash_2, Chk_Other_2, _
+                        Chk_Comma_Flag2, Chk_Space_Flag2, Chk_Tab_Flag2, Chk_Colon_Flag2, Chk_Semicolon_Flag2, Chk_Slash_Flag2, Chk_Other_Flag2}
+                    delim_box.Checked = False
+                Next
                 If (FileTypeRec.delim_comma = 1) Then Chk_Comma_2.Checked = True
                 If (FileTypeRec.delim_space = 1) Then Chk_Space_2.Checked = True
                 If (FileTypeRec.delim_tab = 1) Then Chk_Tab_2.Checked = True
@@ -263,28 +222,6 @@ Partial Friend Class frmMain
                 If (FileTypeRec.delim_semicolon_flag = 1) Then Chk_Semicolon_Flag2.Checked = True
                 If (FileTypeRec.delim_slash_flag = 1) Then Chk_Slash_Flag2.Checked = True
                 If (FileTypeRec.delim_other_flag = 1) Then Chk_Other_Flag2.Checked = True
-                Label6.Visible = True
-                Label7.Visible = True
-                Chk_Colon_2.Visible = True
-                Chk_Colon_Flag2.Visible = True
-                Chk_Comma_2.Visible = True
-                Chk_Comma_Flag2.Visible = True
-                Chk_Other_2.Visible = True
-                Chk_Other_Flag2.Visible = True
-                Chk_Semicolon_2.Visible = True
-                Chk_Semicolon_Flag2.Visible = True
-                Chk_Slash_2.Visible = True
-                Chk_Slash_Flag2.Visible = True
-                Chk_Space_2.Visible = True
-                Chk_Space_Flag2.Visible = True
-                Chk_Tab_2.Visible = True
-                Chk_Tab_Flag2.Visible = True
-                lbl_ExG_Heading.Text = "Enter the field number for each of the parameters listed below."
-                lbl_ExG_BegCol.Text = "Field"
-                txt_ExG_PreviewPane.Text = ""
-                txt_ExG_PreviewPane.Visible = False
-                ListView1.Items.Clear()
-                ListView1.Visible = True
 
         End Select
 
@@ -339,6 +276,90 @@ Partial Friend Class frmMain
 
         ExG_Box.Visible = True
 
+    End Sub
+
+    ''' <summary>
+    ''' Lays the edit panel out for fixed columns, as a fixed-column gauge is shown.
+    ''' </summary>
+    Private Sub RadioButton5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButton5.Click
+        '7/23/02 fix for missing input field names when fixed column files are selected
+        txt_ExG_Month_cols.Visible = True
+        txt_ExG_Day_cols.Visible = True
+        txt_ExG_Year_cols.Visible = True
+        txt_ExG_Hour_cols.Visible = True
+        txt_ExG_Min_cols.Visible = True
+        txt_ExG_Second_cols.Visible = True
+        txt_ExG_Gauge_cols.Visible = True
+        lbl_ExG_Heading.Text = "Enter the beginning column and number of columns for each of the parameters listed below."
+        lbl_ExG_BegCol.Text = "Beginning column"
+        Lbl_ExG_numcols.Visible = True
+        ListView1.Items.Clear()
+        '7/23/02 hide free format window stuff when fixed column files selected
+        ListView1.Visible = False
+        Label6.Visible = False
+        Label7.Visible = False
+        Chk_Colon_2.Visible = False
+        Chk_Colon_Flag2.Visible = False
+        Chk_Comma_2.Visible = False
+        Chk_Comma_Flag2.Visible = False
+        Chk_Other_2.Visible = False
+        Chk_Other_Flag2.Visible = False
+        Chk_Semicolon_2.Visible = False
+        Chk_Semicolon_Flag2.Visible = False
+        Chk_Slash_2.Visible = False
+        Chk_Slash_Flag2.Visible = False
+        Chk_Space_2.Visible = False
+        Chk_Space_Flag2.Visible = False
+        Chk_Tab_2.Visible = False
+        Chk_Tab_Flag2.Visible = False
+        Txt_Other_2.Visible = False
+        Label11.Visible = False
+        Txt_Asc_2.Visible = False
+        txt_ExG_PreviewPane.Text = ""
+        txt_ExG_PreviewPane.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Lays the edit panel out for delimited fields, as a delimited gauge is shown.
+    ''' </summary>
+    Private Sub RadioButton6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButton6.Click
+        txt_ExG_Month_cols.Text = ""
+        txt_ExG_Day_cols.Text = ""
+        txt_ExG_Year_cols.Text = ""
+        txt_ExG_Hour_cols.Text = ""
+        txt_ExG_Min_cols.Text = ""
+        txt_ExG_Second_cols.Text = ""
+        txt_ExG_Gauge_cols.Text = ""
+        txt_ExG_Month_cols.Visible = False
+        txt_ExG_Day_cols.Visible = False
+        txt_ExG_Year_cols.Visible = False
+        txt_ExG_Hour_cols.Visible = False
+        txt_ExG_Min_cols.Visible = False
+        txt_ExG_Second_cols.Visible = False
+        txt_ExG_Gauge_cols.Visible = False
+        Lbl_ExG_numcols.Visible = False
+        Label6.Visible = True
+        Label7.Visible = True
+        Chk_Colon_2.Visible = True
+        Chk_Colon_Flag2.Visible = True
+        Chk_Comma_2.Visible = True
+        Chk_Comma_Flag2.Visible = True
+        Chk_Other_2.Visible = True
+        Chk_Other_Flag2.Visible = True
+        Chk_Semicolon_2.Visible = True
+        Chk_Semicolon_Flag2.Visible = True
+        Chk_Slash_2.Visible = True
+        Chk_Slash_Flag2.Visible = True
+        Chk_Space_2.Visible = True
+        Chk_Space_Flag2.Visible = True
+        Chk_Tab_2.Visible = True
+        Chk_Tab_Flag2.Visible = True
+        lbl_ExG_Heading.Text = "Enter the field number for each of the parameters listed below."
+        lbl_ExG_BegCol.Text = "Field"
+        txt_ExG_PreviewPane.Text = ""
+        txt_ExG_PreviewPane.Visible = False
+        ListView1.Items.Clear()
+        ListView1.Visible = True
     End Sub
 
     ''' <summary>

@@ -38,43 +38,8 @@ Partial Friend Class frmMain
         chk_NewG_FirstRec.Checked = False
         chk_NewG_LastRec.Checked = False
         txt_NewG_ScanInterval.Text = ""
-        txt_NewG_Month_cols.Visible = True
-        txt_NewG_Day_cols.Visible = True
-        txt_NewG_Year_cols.Visible = True
-        txt_NewG_Hour_cols.Visible = True
-        txt_NewG_Min_cols.Visible = True
-        txt_NewG_Second_cols.Visible = True
-        txt_NewG_Gauge_cols.Visible = True
-
-        lbl_NewG_Heading.Text = "Enter the beginning column and number of columns for each of the parameters listed below."
-        lbl_NewG_BegCol.Text = "Beginning column"
-        Label_NewG_numcols.Visible = True
-
-        ' The list is hidden and the preview pane is shown for this layout.
-        ListView2.Items.Clear()
-        ListView2.Visible = False
-
-        txt_NewG_PreviewPane.Text = ""
-        txt_NewG_PreviewPane.Visible = True
-        ' The delimiter controls are both hidden and unchecked, so stale choices cannot affect the
-        ' next gauge.
-        Chk_Colon_1.Visible = False
-        Chk_Colon_Flag1.Visible = False
-        Chk_Comma_1.Visible = False
-        Chk_Comma_Flag1.Visible = False
-        Chk_Other_1.Visible = False
-        Chk_Other_Flag1.Visible = False
-        Chk_SemiColon_1.Visible = False
-        Chk_SemiColon_Flag1.Visible = False
-        Chk_Slash_1.Visible = False
-        Chk_Slash_Flag1.Visible = False
-        Chk_Space_1.Visible = False
-        Chk_Space_Flag1.Visible = False
-        Chk_Tab_1.Visible = False
-        Chk_Tab_Flag1.Visible = False
-        Txt_Other_1.Visible = False
-        Label9.Visible = False
-        Txt_Asc_1.Visible = False
+        RadioButton3.Checked = True
+        RadioButton3_Click(RadioButton3, New System.EventArgs())
 
         Chk_Colon_1.Checked = False
         Chk_Colon_Flag1.Checked = False
@@ -135,6 +100,51 @@ Partial Friend Class frmMain
 
 
     End Sub
+
+    ''' <summary>
+    ''' Lays the new-gauge panel out for fixed columns: column counts and preview pane shown,
+    ''' delimiter choices hidden.
+    ''' </summary>
+    Private Sub RadioButton3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButton3.Click
+        txt_NewG_Month_cols.Visible = True
+        txt_NewG_Day_cols.Visible = True
+        txt_NewG_Year_cols.Visible = True
+        txt_NewG_Hour_cols.Visible = True
+        txt_NewG_Min_cols.Visible = True
+        txt_NewG_Second_cols.Visible = True
+        txt_NewG_Gauge_cols.Visible = True
+
+        lbl_NewG_Heading.Text = "Enter the beginning column and number of columns for each of the parameters listed below."
+        lbl_NewG_BegCol.Text = "Beginning column"
+        Label_NewG_numcols.Visible = True
+
+        ' The list is hidden and the preview pane is shown for this layout.
+        ListView2.Items.Clear()
+        ListView2.Visible = False
+
+        txt_NewG_PreviewPane.Text = ""
+        txt_NewG_PreviewPane.Visible = True
+        ' The delimiter controls are both hidden and unchecked, so stale choices cannot affect the
+        ' next gauge.
+        Chk_Colon_1.Visible = False
+        Chk_Colon_Flag1.Visible = False
+        Chk_Comma_1.Visible = False
+        Chk_Comma_Flag1.Visible = False
+        Chk_Other_1.Visible = False
+        Chk_Other_Flag1.Visible = False
+        Chk_SemiColon_1.Visible = False
+        Chk_SemiColon_Flag1.Visible = False
+        Chk_Slash_1.Visible = False
+        Chk_Slash_Flag1.Visible = False
+        Chk_Space_1.Visible = False
+        Chk_Space_Flag1.Visible = False
+        Chk_Tab_1.Visible = False
+        Chk_Tab_Flag1.Visible = False
+        Txt_Other_1.Visible = False
+        Label9.Visible = False
+        Txt_Asc_1.Visible = False
+    End Sub
+
 #End Region
 
 #Region "Launch Output File Dialog Selected"
