@@ -103,6 +103,53 @@ Partial Friend Class frmMain
         Read_Gauge_File()
     End Sub
 
+    ''' <summary>
+    ''' Writes the current options as record 1 of the settings file, which Me.Load reads back.
+    ''' </summary>
+    Private Sub Cmd_Save_Current_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_Save_Current.Click
+        Dim fn As Integer
+        Dim RISTdefaults As iniTypes.RISTDefaults
+        Dim ticked As New Predicate(Of RadioButton)(Function(b) b.Checked)
+
+        With RISTdefaults
+            .NumFileTypes = NumFileTypes
+            .DefFileType = cboInputFileType.SelectedIndex + 1
+            .DefaultInputDir = DefaultInputDir
+            .DefaultOutputDir = DefaultOutputDir
+            .OutputUnits = cboOutputUnits.SelectedIndex
+            .EnergyEquation = Array.FindIndex(New RadioButton() {_optEquation_0, _optEquation_1, _optEquation_2}, ticked)
+            .SBHours = Val(txtSBHours.Text)
+            .SBPrecip = Val(txtSBPrecip.Text)
+            .SBPrecipUnits = .OutputUnits
+            .StormsToInclude = -CShort(_optRUSLEStorms_1.Checked)
+            If Rbtn_Omit_Any_RUSLE.Checked Then .rusle_omit_opts = 2 Else .rusle_omit_opts = 1
+            .rusle_filter_option = -(Chk_Prec_RUSLE.Checked) - 2 * (Chk_Intens_RUSLE.Checked) - 4 * (Chk_DUR_RUSLE.Checked)
+            .RUSLE_Prec = Val(Txt_Prec_T_RUSLE.Text)
+            .RUSLE_Int = Val(Txt_Intens_RUSLE.Text)
+            .RUSLE_Dur = Val(Txt_Dur_RUSLE.Text)
+            .RUSLE_Intens_int = 1 + Array.FindIndex(New RadioButton() {Rbtn_RUSLE_5, Rbtn_RUSLE_10, Rbtn_RUSLE_15, Rbtn_RUSLE_30, Rbtn_RUSLE_60}, ticked)
+            .RUSLE_Gap_On = -CShort(ChkBxRUSLEGapOn.Checked)
+            .WEPPBkptOption = -CShort(RadioButton2.Checked)
+            .SWAT_Gap_On = -CShort(ChkBxSWATGapOn.Checked)
+            .Annag_Clim_Station = -CShort(Chk_Clim_Sta_AGNPS.Checked)
+            If _optOtherOutput_2.Checked Then .OtherOutput = 2 Else .OtherOutput = 3
+            .IntMinutes = Val(txtIntMinutes.Text)
+            .other_max_pts = Val(txtPoints.Text)
+            .other_filter = -CShort(Chk_Strm_T.Checked)
+            .other_omit_opts = -CShort(Rbtn_ANY.Checked)
+            .other_filter_option = -(Chk_Omit_Prec_Other.Checked) - 2 * (Chk_Omit_Intens_Other.Checked) - 4 * (Chk_Omit_Dur_Other.Checked)
+            .Other_Prec = Val(Txt_Strm_T_Other.Text)
+            .Other_Int = Val(Txt_Intens_Other.Text)
+            .Other_Dur = Val(Txt_Dur_Other.Text)
+            .Other_Intens_int = 1 + Array.FindIndex(New RadioButton() {Rbtn_Other_5, Rbtn_Other_10, Rbtn_Other_15, Rbtn_Other_20, Rbtn_Other_30, Rbtn_Other_60}, ticked)
+        End With
+
+        fn = FreeFile()
+        FileOpen(fn, INIFile, OpenMode.Random)
+        FilePut(fn, RISTdefaults, 1)
+        FileClose(fn)
+    End Sub
+
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
         GroupBox1.Visible = False
         cmdProcessData.Enabled = True
