@@ -41,6 +41,15 @@ Public Class RusleTests
     End Sub
 
     <Fact>
+    Public Sub StartOnAboutPanelGivesProcessDataBack()
+        Dim f = MainForm()
+        f.cmdAbout.PerformClick()
+        Assert.True(f.GroupBox1.Visible And Not f.cmdProcessData.Enabled)
+        f.cmdOK.PerformClick()
+        Assert.True(f.cmdProcessData.Enabled And Not f.GroupBox1.Visible)
+    End Sub
+
+    <Fact>
     Public Sub OutputRowIsUsableOnlyWhileTicked()
         Dim f = MainForm()
         f.TabControl1.SelectedTab = f.TabPage2
@@ -48,6 +57,8 @@ Public Class RusleTests
         f._chkOutputFormat_1.Checked = True
         f._chkOutputFormat_3.Focus()
         Assert.True(f._txtOutputFile_1.Enabled And f._cmdOutputBrowse_1.Enabled And f._cmdOutputOptions_1.Enabled)
+        Press(f._cmdOutputBrowse_1, pick:="/tmp/storms.wepp")
+        Assert.Equal("/tmp/storms.wepp", f._txtOutputFile_1.Text)
         f._chkOutputFormat_1.Focus()
         f._chkOutputFormat_1.Checked = False
         f._chkOutputFormat_3.Focus()
