@@ -44,7 +44,6 @@ Module GlobalVars
     ' RUSLE options: energy equation, storm break and storm omission.
     Public EnergyEquation As Short
     Public SBHours, SBPrecip As Single
-    Public SBPrecipUnits As Short
     Public StormsToInclude, Rusle_omit_opts As Short
     Public Storm_Threshold_RUSLE, Dur_Threshold_RUSLE, Intens_Threshold_RUSLE As Single
     Public RUSLE_Intens_int As Integer

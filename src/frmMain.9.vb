@@ -28,7 +28,6 @@ Partial Friend Class frmMain
             EnergyEquation = .EnergyEquation
             SBHours = .SBHours
             SBPrecip = .SBPrecip
-            SBPrecipUnits = .SBPrecipUnits
             StormsToInclude = .StormsToInclude
             Rusle_omit_opts = .rusle_omit_opts
             RUSLE_Intens_int = .RUSLE_Intens_int
