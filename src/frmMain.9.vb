@@ -108,7 +108,6 @@ Partial Friend Class frmMain
     Private Sub Cmd_Save_Current_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_Save_Current.Click
         Dim fn As Integer
         Dim RISTdefaults As iniTypes.RISTDefaults
-        Dim ticked As New Predicate(Of RadioButton)(Function(b) b.Checked)
 
         With RISTdefaults
             .NumFileTypes = NumFileTypes
@@ -116,7 +115,7 @@ Partial Friend Class frmMain
             .DefaultInputDir = DefaultInputDir
             .DefaultOutputDir = DefaultOutputDir
             .OutputUnits = cboOutputUnits.SelectedIndex
-            .EnergyEquation = Array.FindIndex(New RadioButton() {_optEquation_0, _optEquation_1, _optEquation_2}, ticked)
+            .EnergyEquation = Ticked_Index(_optEquation_0, _optEquation_1, _optEquation_2) - 1
             .SBHours = Val(txtSBHours.Text)
             .SBPrecip = Val(txtSBPrecip.Text)
             .SBPrecipUnits = .OutputUnits
@@ -126,7 +125,7 @@ Partial Friend Class frmMain
             .RUSLE_Prec = Val(Txt_Prec_T_RUSLE.Text)
             .RUSLE_Int = Val(Txt_Intens_RUSLE.Text)
             .RUSLE_Dur = Val(Txt_Dur_RUSLE.Text)
-            .RUSLE_Intens_int = 1 + Array.FindIndex(New RadioButton() {Rbtn_RUSLE_5, Rbtn_RUSLE_10, Rbtn_RUSLE_15, Rbtn_RUSLE_30, Rbtn_RUSLE_60}, ticked)
+            .RUSLE_Intens_int = Ticked_Index(Rbtn_RUSLE_5, Rbtn_RUSLE_10, Rbtn_RUSLE_15, Rbtn_RUSLE_30, Rbtn_RUSLE_60)
             .RUSLE_Gap_On = -CShort(ChkBxRUSLEGapOn.Checked)
             .WEPPBkptOption = -CShort(RadioButton2.Checked)
             .SWAT_Gap_On = -CShort(ChkBxSWATGapOn.Checked)
@@ -140,7 +139,7 @@ Partial Friend Class frmMain
             .Other_Prec = Val(Txt_Strm_T_Other.Text)
             .Other_Int = Val(Txt_Intens_Other.Text)
             .Other_Dur = Val(Txt_Dur_Other.Text)
-            .Other_Intens_int = 1 + Array.FindIndex(New RadioButton() {Rbtn_Other_5, Rbtn_Other_10, Rbtn_Other_15, Rbtn_Other_20, Rbtn_Other_30, Rbtn_Other_60}, ticked)
+            .Other_Intens_int = Ticked_Index(Rbtn_Other_5, Rbtn_Other_10, Rbtn_Other_15, Rbtn_Other_20, Rbtn_Other_30, Rbtn_Other_60)
         End With
 
         fn = FreeFile()
@@ -189,43 +188,19 @@ Partial Friend Class frmMain
     Private Sub chk_RUSLE_opts(ByRef R_outputs As Boolean)
         Dim bad As String = ""
 
-        If _optEquation_1.Checked Then
-            EnergyEquation = 1
-        ElseIf _optEquation_2.Checked Then
-            EnergyEquation = 2
-        Else
-            EnergyEquation = 0
-        End If
+        EnergyEquation = Ticked_Index(_optEquation_0, _optEquation_1, _optEquation_2) - 1
         If Not IsNumeric(txtSBHours.Text) Then bad = "storm break hours"
         If Not IsNumeric(txtSBPrecip.Text) Then bad = "storm break precipitation"
         If _optRUSLEStorms_1.Checked Then StormsToInclude = 1 Else StormsToInclude = 0
         If Rbtn_Omit_Any_RUSLE.Checked Then Rusle_omit_opts = 2 Else Rusle_omit_opts = 1
-
-        ' An unticked condition must not decide: under ALL it is always met, under ANY never.
-        If Rusle_omit_opts = 1 Then
-            Storm_Threshold_RUSLE = Single.MaxValue : Intens_Threshold_RUSLE = Single.MaxValue : Dur_Threshold_RUSLE = Single.MaxValue
-        Else
-            Storm_Threshold_RUSLE = 0 : Intens_Threshold_RUSLE = 0 : Dur_Threshold_RUSLE = 0
-        End If
         If StormsToInclude = 1 Then
-            If Chk_Prec_RUSLE.Checked Then
-                If IsNumeric(Txt_Prec_T_RUSLE.Text) Then Storm_Threshold_RUSLE = Txt_Prec_T_RUSLE.Text Else bad = "precipitation threshold"
-            End If
-            If Chk_Intens_RUSLE.Checked Then
-                If IsNumeric(Txt_Intens_RUSLE.Text) Then Intens_Threshold_RUSLE = Txt_Intens_RUSLE.Text Else bad = "intensity threshold"
-            End If
-            If Chk_DUR_RUSLE.Checked Then
-                If IsNumeric(Txt_Dur_RUSLE.Text) Then Dur_Threshold_RUSLE = Txt_Dur_RUSLE.Text Else bad = "duration threshold"
-            End If
+            Storm_Threshold_RUSLE = Threshold(Chk_Prec_RUSLE, Txt_Prec_T_RUSLE, Rusle_omit_opts = 1, "precipitation threshold", bad)
+            Intens_Threshold_RUSLE = Threshold(Chk_Intens_RUSLE, Txt_Intens_RUSLE, Rusle_omit_opts = 1, "intensity threshold", bad)
+            Dur_Threshold_RUSLE = Threshold(Chk_DUR_RUSLE, Txt_Dur_RUSLE, Rusle_omit_opts = 1, "duration threshold", bad)
             If Not (Chk_Prec_RUSLE.Checked Or Chk_Intens_RUSLE.Checked Or Chk_DUR_RUSLE.Checked) Then StormsToInclude = 0
         End If
-
         ' Columns 1 to 5 of the RUSLE intensity table are the 5, 10, 15, 30 and 60-minute peaks.
-        RUSLE_Intens_int = 4
-        If Rbtn_RUSLE_5.Checked Then RUSLE_Intens_int = 1
-        If Rbtn_RUSLE_10.Checked Then RUSLE_Intens_int = 2
-        If Rbtn_RUSLE_15.Checked Then RUSLE_Intens_int = 3
-        If Rbtn_RUSLE_60.Checked Then RUSLE_Intens_int = 5
+        RUSLE_Intens_int = Ticked_Index(Rbtn_RUSLE_5, Rbtn_RUSLE_10, Rbtn_RUSLE_15, Rbtn_RUSLE_30, Rbtn_RUSLE_60)
         If ChkBxRUSLEGapOn.Checked Then RUSLE_Gaps_on = 1 Else RUSLE_Gaps_on = 0
 
         If bad <> "" Then
@@ -254,38 +229,40 @@ Partial Friend Class frmMain
         End If
         If Chk_Strm_T.Checked Then Storm_Filter = 1 Else Storm_Filter = 0
         If Rbtn_ANY.Checked Then other_omit_opt = 1 Else other_omit_opt = 0
-
-        If other_omit_opt = 0 Then
-            Storm_Threshold_Other = Single.MaxValue : Intens_Threshold_Other = Single.MaxValue : Dur_Threshold_Other = Single.MaxValue
-        Else
-            Storm_Threshold_Other = 0 : Intens_Threshold_Other = 0 : Dur_Threshold_Other = 0
-        End If
         If Storm_Filter = 1 Then
-            If Chk_Omit_Prec_Other.Checked Then
-                If IsNumeric(Txt_Strm_T_Other.Text) Then Storm_Threshold_Other = Txt_Strm_T_Other.Text Else bad = "precipitation threshold"
-            End If
-            If Chk_Omit_Intens_Other.Checked Then
-                If IsNumeric(Txt_Intens_Other.Text) Then Intens_Threshold_Other = Txt_Intens_Other.Text Else bad = "intensity threshold"
-            End If
-            If Chk_Omit_Dur_Other.Checked Then
-                If IsNumeric(Txt_Dur_Other.Text) Then Dur_Threshold_Other = Txt_Dur_Other.Text Else bad = "duration threshold"
-            End If
+            Storm_Threshold_Other = Threshold(Chk_Omit_Prec_Other, Txt_Strm_T_Other, other_omit_opt = 0, "precipitation threshold", bad)
+            Intens_Threshold_Other = Threshold(Chk_Omit_Intens_Other, Txt_Intens_Other, other_omit_opt = 0, "intensity threshold", bad)
+            Dur_Threshold_Other = Threshold(Chk_Omit_Dur_Other, Txt_Dur_Other, other_omit_opt = 0, "duration threshold", bad)
             If Not (Chk_Omit_Prec_Other.Checked Or Chk_Omit_Intens_Other.Checked Or Chk_Omit_Dur_Other.Checked) Then Storm_Filter = 0
         End If
-
         ' Columns 1 to 6 of the Other intensity table are the 5, 10, 15, 20, 30 and 60-minute peaks.
-        other_intens_int = 5
-        If Rbtn_Other_5.Checked Then other_intens_int = 1
-        If Rbtn_Other_10.Checked Then other_intens_int = 2
-        If Rbtn_Other_15.Checked Then other_intens_int = 3
-        If Rbtn_Other_20.Checked Then other_intens_int = 4
-        If Rbtn_Other_60.Checked Then other_intens_int = 6
+        other_intens_int = Ticked_Index(Rbtn_Other_5, Rbtn_Other_10, Rbtn_Other_15, Rbtn_Other_20, Rbtn_Other_30, Rbtn_Other_60)
 
         If bad <> "" Then
             MsgBox("Other Options: the " & bad & " must be a number.", MsgBoxStyle.Exclamation)
             O_outputs = False
         End If
     End Sub
+
+    ''' <summary>
+    ''' A ticked omission condition's threshold, from its box; what names it in bad when the box
+    ''' holds no number. An unticked condition must not decide: under ALL it is always met, under
+    ''' ANY never.
+    ''' </summary>
+    Private Function Threshold(ByVal condition As CheckBox, ByVal box As TextBox, ByVal all As Boolean, ByVal what As String, ByRef bad As String) As Single
+        If Not condition.Checked Then
+            If all Then Return Single.MaxValue Else Return 0
+        End If
+        If Not IsNumeric(box.Text) Then bad = what : Return 0
+        Return CSng(box.Text)
+    End Function
+
+    ''' <summary>
+    ''' The 1-based position of the ticked button among buttons, 0 when none is ticked.
+    ''' </summary>
+    Private Function Ticked_Index(ByVal ParamArray buttons() As RadioButton) As Short
+        Return 1 + Array.FindIndex(buttons, Function(b) b.Checked)
+    End Function
 
     ''' <summary>
     ''' Shows the first record's date and time and the chosen interval on the Fixed Interval panel.
