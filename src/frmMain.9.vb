@@ -142,6 +142,12 @@ Partial Friend Class frmMain
             .Other_Intens_int = Ticked_Index(Rbtn_Other_5, Rbtn_Other_10, Rbtn_Other_15, Rbtn_Other_20, Rbtn_Other_30, Rbtn_Other_60)
         End With
 
+        ' The record must fit the file's 128-byte records, or FilePut stops halfway through it. Its
+        ' fixed fields and the folders' two length prefixes take 82 bytes.
+        If 82 + Len(DefaultInputDir) + Len(DefaultOutputDir) > 128 Then
+            MsgBox("The options were not saved: the input and output folder names are too long.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         fn = FreeFile()
         FileOpen(fn, INIFile, OpenMode.Random)
         FilePut(fn, RISTdefaults, 1)

@@ -58,4 +58,14 @@ Public Class SettingsTests
         Assert.DoesNotContain("03/20/2001", report)
     End Sub
 
+    <Fact>
+    Public Sub FoldersTooLongForTheRecordAreNotSaved()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "rainfall-records-of-the-upper-watershed")
+        Directory.CreateDirectory(folder)
+        Dim f = MainForm()
+        Press(f.cmdFileBrowse, pick:=Path.Combine(folder, "gauge.csv"))
+        Assert.Equal({"The options were not saved: the input and output folder names are too long."}, Press(f.Cmd_Save_Current))
+        Assert.Equal(shipped, File.ReadAllBytes(RIST.INIFile))
+    End Sub
+
 End Class
