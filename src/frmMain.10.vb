@@ -21,20 +21,26 @@ Partial Friend Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Lists every day from the start date through the end date, as month/day/year.
+    ''' Lists every day from the start date through the end date, as month/day/year, among RUSLE's
+    ''' missing days or SWAT's.
     ''' </summary>
-    Private Sub cmdAddRUSLEperiod_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAddRUSLEperiod.Click
+    Private Sub cmdAddRUSLEperiod_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAddRUSLEperiod.Click, cmdAddPeriod.Click
+        Dim list As ListBox = Lst_RUSLE_Missing
         Dim day As Date = RUSLE_day_start.Value.Date
-        Do While day <= RUSLE_day_end.Value.Date
-            Lst_RUSLE_Missing.Items.Add(day.ToString("MM/dd/yyyy", mycult))
+        Dim last As Date = RUSLE_day_end.Value.Date
+        If eventSender Is cmdAddPeriod Then list = lstMissingDays : day = DateTimePicker2.Value.Date : last = DateTimePicker3.Value.Date
+        Do While day <= last
+            list.Items.Add(day.ToString("MM/dd/yyyy", mycult))
             day = day.AddDays(1)
         Loop
     End Sub
 
-    Private Sub cmd_rem_rusle_days_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_rem_rusle_days.Click
+    Private Sub cmd_rem_rusle_days_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_rem_rusle_days.Click, cmdRemoveDays.Click
         Dim i As Integer
-        For i = Lst_RUSLE_Missing.SelectedIndices.Count - 1 To 0 Step -1
-            Lst_RUSLE_Missing.Items.RemoveAt(Lst_RUSLE_Missing.SelectedIndices(i))
+        Dim list As ListBox = Lst_RUSLE_Missing
+        If eventSender Is cmdRemoveDays Then list = lstMissingDays
+        For i = list.SelectedIndices.Count - 1 To 0 Step -1
+            list.Items.RemoveAt(list.SelectedIndices(i))
         Next
     End Sub
 
@@ -104,21 +110,6 @@ Partial Friend Class frmMain
 
     Private Sub _cmdOutputOptions_3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _cmdOutputOptions_3.Click
         SWAT_Box.Visible = True
-    End Sub
-
-    Private Sub cmdAddPeriod_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAddPeriod.Click
-        Dim day As Date = DateTimePicker2.Value.Date
-        Do While day <= DateTimePicker3.Value.Date
-            lstMissingDays.Items.Add(day.ToString("MM/dd/yyyy", mycult))
-            day = day.AddDays(1)
-        Loop
-    End Sub
-
-    Private Sub cmdRemoveDays_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRemoveDays.Click
-        Dim i As Integer
-        For i = lstMissingDays.SelectedIndices.Count - 1 To 0 Step -1
-            lstMissingDays.Items.RemoveAt(lstMissingDays.SelectedIndices(i))
-        Next
     End Sub
 
     ''' <summary>

@@ -47,10 +47,10 @@ Partial Friend Class frmMain
             cboOutputUnits.SelectedIndex = OutputUnits
 
             ' The option buttons of each group are numbered as the stored codes.
-            CType(fraEnergyEq.Controls("_optEquation_" & EnergyEquation), RadioButton).Checked = True
+            Tick(EnergyEquation + 1, _optEquation_0, _optEquation_1, _optEquation_2)
             txtSBHours.Text = SBHours
             txtSBPrecip.Text = SBPrecip
-            CType(fraSBOptions.Controls("_optRUSLEStorms_" & StormsToInclude), RadioButton).Checked = True
+            Tick(StormsToInclude + 1, _optRUSLEStorms_0, _optRUSLEStorms_1)
             Rbtn_Omit_All_RUSLE.Checked = (Rusle_omit_opts <> 2)
             Rbtn_Omit_Any_RUSLE.Checked = (Rusle_omit_opts = 2)
             ' The filter options hold the ticked conditions: 1 precipitation, 2 intensity, 4 duration.
@@ -60,11 +60,7 @@ Partial Friend Class frmMain
             Txt_Prec_T_RUSLE.Text = .RUSLE_Prec
             Txt_Intens_RUSLE.Text = .RUSLE_Int
             Txt_Dur_RUSLE.Text = .RUSLE_Dur
-            Rbtn_RUSLE_5.Checked = (RUSLE_Intens_int = 1)
-            Rbtn_RUSLE_10.Checked = (RUSLE_Intens_int = 2)
-            Rbtn_RUSLE_15.Checked = (RUSLE_Intens_int = 3)
-            Rbtn_RUSLE_30.Checked = (RUSLE_Intens_int = 4)
-            Rbtn_RUSLE_60.Checked = (RUSLE_Intens_int = 5)
+            Tick(RUSLE_Intens_int, Rbtn_RUSLE_5, Rbtn_RUSLE_10, Rbtn_RUSLE_15, Rbtn_RUSLE_30, Rbtn_RUSLE_60)
             ChkBxRUSLEGapOn.Checked = (RUSLE_Gaps_on = 1)
 
             RadioButton1.Checked = (WEPPBkptOption = 0)
@@ -85,12 +81,7 @@ Partial Friend Class frmMain
             Txt_Strm_T_Other.Text = .Other_Prec
             Txt_Intens_Other.Text = .Other_Int
             Txt_Dur_Other.Text = .Other_Dur
-            Rbtn_Other_5.Checked = (other_intens_int = 1)
-            Rbtn_Other_10.Checked = (other_intens_int = 2)
-            Rbtn_Other_15.Checked = (other_intens_int = 3)
-            Rbtn_Other_20.Checked = (other_intens_int = 4)
-            Rbtn_Other_30.Checked = (other_intens_int = 5)
-            Rbtn_Other_60.Checked = (other_intens_int = 6)
+            Tick(other_intens_int, Rbtn_Other_5, Rbtn_Other_10, Rbtn_Other_15, Rbtn_Other_20, Rbtn_Other_30, Rbtn_Other_60)
         End With
 
         ' The gauge count comes from the gauge file itself, whose last record is not padded to the
@@ -269,6 +260,13 @@ Partial Friend Class frmMain
     Private Function Ticked_Index(ByVal ParamArray buttons() As RadioButton) As Short
         Return 1 + Array.FindIndex(buttons, Function(b) b.Checked)
     End Function
+
+    ''' <summary>
+    ''' Ticks the button at the 1-based position index among buttons, as Ticked_Index reads it.
+    ''' </summary>
+    Private Sub Tick(ByVal index As Integer, ByVal ParamArray buttons() As RadioButton)
+        buttons(index - 1).Checked = True
+    End Sub
 
     ''' <summary>
     ''' Shows the first record's date and time and the chosen interval on the Fixed Interval panel.
