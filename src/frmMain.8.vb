@@ -95,6 +95,8 @@ Partial Friend Class frmMain
 					MsgBox("Enter a RUSLE output file.", 48)
 					Exit Sub
 				End If
+			Else
+				out_filenames(0) = Trim(_txtOutputFile_0.Text)
 			End If
 		Else
 			out_filenames(0) = ""

@@ -89,6 +89,18 @@ Public Class RusleTests
     End Sub
 
     <Fact>
+    Public Sub ProcessDataRefusesRusleOutputNamedAsInputOrAnotherOutput()
+        SetUp(ThreeStorms, 0, 1)
+        Dim f = MainForm()
+        f._txtOutputFile_0.Text = f.txtFileDirName.Text
+        Assert.Equal({"The output file for RUSLE is the same as the input file.  You must correct this before continuing."}, Press(f.cmdProcessData))
+        Assert.Equal(ThreeStorms, File.ReadAllLines(f.txtFileDirName.Text))
+        f._txtOutputFile_0.Text = f._txtOutputFile_1.Text
+        Assert.Equal({"The output file for RUSLE is the same as the output file for WEPP.  You must correct this before continuing."}, Press(f.cmdProcessData))
+        Assert.Equal(0, New FileInfo(f._txtOutputFile_1.Text).Length)
+    End Sub
+
+    <Fact>
     Public Sub MinutesElapsedCrossesMonthAndYearEnds()
         Dim a As New RIST.LineofData With {.Year = 2000, .Month = 2, .Day = 29, .Hours = 23, .Minutes = 50, .Seconds = 30}
         Dim b As New RIST.LineofData With {.Year = 2000, .Month = 3, .Day = 1, .Hours = 0, .Minutes = 10}
