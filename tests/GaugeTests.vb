@@ -2,20 +2,7 @@
 ''' Each test changes RIST.GAUGE through the form; the shipped file is put back afterwards.
 ''' </summary>
 Public Class GaugeTests
-    Implements IDisposable
-
-    ReadOnly shipped() As Byte
-
-    Public Sub New()
-        Restart()
-        MainForm()
-        shipped = File.ReadAllBytes(RIST.Gauge_file)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        File.WriteAllBytes(RIST.Gauge_file, shipped)
-        Restart()
-    End Sub
+    Inherits KeepsShippedFiles
 
     ''' <summary>
     ''' Opens New gauge and fills its name, tip value and the gauge reading as interval depths.
@@ -106,7 +93,7 @@ Public Class GaugeTests
         Dim f = NewGauge("RAINGAUGE")
         Assert.Equal({"The gauge name must have 1 to 8 characters."}, Press(f.cmd_NewG_Finished))
         Assert.True(f.NewGBox.Visible)
-        Assert.Equal(shipped, File.ReadAllBytes(RIST.Gauge_file))
+        Assert.Equal(shipped_gauges, File.ReadAllBytes(RIST.Gauge_file))
     End Sub
 
 End Class

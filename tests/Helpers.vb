@@ -58,3 +58,27 @@ Module Helpers
     End Function
 
 End Module
+
+''' <summary>
+''' Base of the tests that change RIST.INI or RIST.GAUGE through the form: the form is loaded
+''' afresh before each test, and both shipped files are put back after it.
+''' </summary>
+Public MustInherit Class KeepsShippedFiles
+    Implements IDisposable
+
+    Protected ReadOnly shipped_ini(), shipped_gauges() As Byte
+
+    Protected Sub New()
+        Restart()
+        MainForm()
+        shipped_ini = File.ReadAllBytes(RIST.INIFile)
+        shipped_gauges = File.ReadAllBytes(RIST.Gauge_file)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.WriteAllBytes(RIST.INIFile, shipped_ini)
+        File.WriteAllBytes(RIST.Gauge_file, shipped_gauges)
+        Restart()
+    End Sub
+
+End Class

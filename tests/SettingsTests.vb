@@ -2,20 +2,7 @@
 ''' Saves options through the form; the shipped RIST.INI is put back afterwards.
 ''' </summary>
 Public Class SettingsTests
-    Implements IDisposable
-
-    ReadOnly shipped() As Byte
-
-    Public Sub New()
-        Restart()
-        MainForm()
-        shipped = File.ReadAllBytes(RIST.INIFile)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        File.WriteAllBytes(RIST.INIFile, shipped)
-        Restart()
-    End Sub
+    Inherits KeepsShippedFiles
 
     <Fact>
     Public Sub SavedOptionsComeBackAtNextStartAndRuleProcessing()
@@ -65,7 +52,7 @@ Public Class SettingsTests
         Dim f = MainForm()
         Press(f.cmdFileBrowse, pick:=Path.Combine(folder, "gauge.csv"))
         Assert.Equal({"The options were not saved: the input and output folder names are too long."}, Press(f.Cmd_Save_Current))
-        Assert.Equal(shipped, File.ReadAllBytes(RIST.INIFile))
+        Assert.Equal(shipped_ini, File.ReadAllBytes(RIST.INIFile))
     End Sub
 
 End Class
