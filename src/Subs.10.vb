@@ -234,7 +234,7 @@ End_GetLine:
 
                 Else
                     flds(fldcod) = flds(fldcod) + ch
-                    If gx = Len(rec) Then Exit Do
+                    If gx >= Len(rec) Then Exit Do
                 End If
 
             Loop

@@ -343,7 +343,7 @@ Partial Module Subs
 
                         ' The number of blocks is the ceiling of the minute count over the scan
                         ' interval. Example: UBound 40 and ScanInterval 15 give 3 blocks, 1-15,
-                        ' 16-30 and 31-45.
+                        ' 16-30 and 31-40; the last block ends with the array.
                         num_scan_min_steps = Int(num_scan_min_steps_orig / ScanInterval)
                         If num_scan_min_steps_orig / ScanInterval > num_scan_min_steps Then
                             num_scan_steps = num_scan_min_steps + 1
@@ -365,11 +365,11 @@ Partial Module Subs
                                 tf1(j1) = tf2(j1 - 1) + 1
                                 tf2(j1) = tf2(j1 - 1) + CInt(ScanInterval)
                             End If
+                            If tf2(j1) > UBound(precip_minutes) Then tf2(j1) = UBound(precip_minutes)
                             dt(j1) = CInt(ScanInterval)
 
                             For k1 = tf1(j1) To tf2(j1)
-                                ' The last block can run past the array, so minutes beyond UBound
-                                ' add nothing to its total.
+                                ' The last block is still divided by the whole scan interval below.
                                 If k1 <= UBound(precip_minutes) Then total_prec(j1) = total_prec(j1) + precip_minutes(k1)
                             Next
                             ' y is the block's mean depth per minute.

@@ -79,7 +79,7 @@ Partial Module Subs
         ' write the last records to a temp file to
         ' recalculate interval data and check for interval data if we
         ' are using scanning data. a flag in call YEARS_OF_RECORD that adds data to the daily interval flag
-        On Error GoTo FinalSaveAndClose
+        On Error GoTo ErrorHandler
         k = 0 ' the number of records in the file
 
         FileOpen(FNum, InputFileName, OpenMode.Input)
@@ -96,6 +96,9 @@ Partial Module Subs
                 ' Rec_Period(0) is set only from the first record, and Rec_Period(1) is
                 ' overwritten until the last one.
                 Rec_Period(0) = Date.Parse(date2string(L1.Year, L1.Month, L1.Day, L1.Hours, L1.Minutes, L1.Seconds), mycult)
+                ' Storm years cut to two digits are later read back within the hundred years
+                ' that start at the first record's year.
+                mycult.DateTimeFormat.Calendar.TwoDigitYearMax = Rec_Period(0).Year + 99
             End If
             Rec_Period(1) = Date.Parse(date2string(L1.Year, L1.Month, L1.Day, L1.Hours, L1.Minutes, L1.Seconds), mycult)
             k = k + 1
@@ -111,6 +114,7 @@ Partial Module Subs
             Next
             FileClose(FNum)
             FileOpen(FNum, InputFileName, OpenMode.Input)
+            HeaderSkip(FNum)
             For j = 1 To (k - 10)
                 dataline = LineInput(FNum)
             Next
@@ -129,14 +133,14 @@ Partial Module Subs
             leftover_precs = 0
             'leftover_precs is the number of lines looked back to find the most different coordinate
             back_rec = 9
-            ' Walks back from the tenth record until one is at least 2 minutes before the last.
-            ' leftover_precs counts the steps taken.
+            ' Walks back from the tenth record until one is at least 2 minutes before the last, or
+            ' to the first of the ten. leftover_precs counts the steps taken.
             Do
                 prevcoord = lastC2(back_rec)
                 minutes_between = Minutes_Elapsed(prevcoord, lastC)
                 back_rec = back_rec - 1
                 leftover_precs = leftover_precs + 1
-            Loop While minutes_between < 2
+            Loop While minutes_between < 2 And back_rec > 0
         End If
 
         FileClose(FNum)
@@ -160,7 +164,6 @@ Partial Module Subs
                 For j = 1 To HeaderRec
                     dataline = LineInput(FNum)
                     rec_num = rec_num + 1
-                    PrintLine(FNum2, "[HEADER RECORD]")
                 Next
             End If
 
@@ -404,10 +407,11 @@ FinalSaveAndClose:
 
 ErrorHandler:
         errMsg = "Data input error in " & InputFileName & "."
-        MsgBox(errMsg, MsgBoxStyle.Exclamation)
+        ' GetLine has already reported a line it could not read.
+        If Not DataError Then MsgBox(errMsg, MsgBoxStyle.Exclamation)
         ' Sets DataError so later processing can tell that this file failed.
         DataError = True
-        FileClose(FNum)
+        FileClose(FNum, FNum2)
     End Sub
 
 End Module

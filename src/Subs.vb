@@ -51,7 +51,7 @@ Partial Module Subs
 
         Endmin = EndTime.Hours * 60 + EndTime.Minutes
         Startmin = StartTime.Hours * 60 + StartTime.Minutes
-        If EndTime.Day = StartTime.Day Then
+        If EndTime.Year = StartTime.Year And EndJulDay = StartJulDay Then
             minutes_diff = Endmin - Startmin
         Else
             ' Rest of the start day plus the elapsed part of the end day; 22:00 on 10 Mar to 01:00
@@ -272,6 +272,7 @@ Partial Module Subs
                 ' Only the last record closes the final storm; every earlier storm is closed by
                 ' the split above.
                 If i = stormrecs Then
+                    StormLinesofData(NumStorms) = StormLinesofData(NumStorms) + 1
                     PrcpRecCopy2(NumStorms) = tmpLine1
                     StormindexTemp2(NumStorms) = i
                 End If

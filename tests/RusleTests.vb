@@ -108,6 +108,42 @@ Public Class RusleTests
         Dim c As New RIST.LineofData With {.Year = 2000, .Month = 12, .Day = 31, .Hours = 23, .Minutes = 0}
         Dim d As New RIST.LineofData With {.Year = 2001, .Month = 1, .Day = 2, .Hours = 1, .Minutes = 0}
         Assert.Equal(1560, RIST.Minutes_Elapsed(c, d), 6)
+        ' The storm minutes count a whole month between the same day numbers.
+        Dim e As New RIST.LineofData With {.Year = 2001, .Month = 3, .Day = 10, .Hours = 10}
+        Dim g As New RIST.LineofData With {.Year = 2001, .Month = 4, .Day = 10, .Hours = 11}
+        Assert.Equal(44700.0, CDbl(RIST.minutes_diff(e, g)), 6)
+    End Sub
+
+    <Fact>
+    Public Sub LastRecordOptionClipsRecordsCloseToTheLastOne()
+        ' After a header line, eleven records five minutes apart and a twelfth a minute later.
+        Dim outp As String = SetUp({"Month,Day,Year,Hour,Minute,Second,Rain"}.Concat(Enumerable.Range(0, 11).Select(Function(m) "3,1,2001,10," & m * 5 & ",0,0.10")).Concat({"3,1,2001,10,51,0,0.10"}).ToArray(), 0)
+        RIST.FileTypeData(1, 17) = 1
+        RIST.FileTypeData(1, 20) = 1
+        Assert.StartsWith("Finished processing", Press(MainForm().cmdProcessData).Single())
+        Assert.Contains("03/01/2001    1.00 ", File.ReadAllText(outp))
+
+        ' The last ten records all lie within two minutes of the last one.
+        MainForm().txtFileDirName.Text = TempFile({"3,1,2001,10,0,0,0.10", "3,1,2001,10,15,0,0.10", "3,1,2001,10,30,0,0.10"}.Concat(Enumerable.Range(0, 10).Select(Function(t) "3,1,2001,10,40," & t * 5 & ",0.10")).ToArray())
+        RIST.FileTypeData(1, 20) = 0
+        Assert.StartsWith("Finished processing", Press(MainForm().cmdProcessData).Single())
+        Assert.Contains("03/01/2001    0.40 ", File.ReadAllText(outp))
+    End Sub
+
+    <Fact>
+    Public Sub ScanIntervalGaugeFillsEveryBlockOfTheStorm()
+        Dim outp As String = SetUp({"Month,Day,Year,Hour,Minute,Second,Rain"}.Concat(ThreeStorms).ToArray(), 0)
+        RIST.FileTypeData(1, 20) = 1
+        RIST.FileTypeData(1, 23) = 15
+        Dim f = MainForm()
+        f._cmdOutputOptions_0.PerformClick()
+        f.ChkBxRUSLEGapOn.Checked = True
+        f.RUSLE_OK.PerformClick()
+        Assert.StartsWith("Finished processing", Press(f.cmdProcessData).Single())
+        Assert.Contains("03/01/2001    0.70 ", File.ReadAllText(outp))
+        ' The program's copy of the input holds one placeholder for the header line.
+        Dim copy = File.ReadAllLines(Path.Combine(Path.GetDirectoryName(RIST.INIFile), "tempdata.txt"))
+        Assert.Equal({"[HEADER RECORD]", ThreeStorms(0)}, copy.Take(2))
     End Sub
 
 End Class
