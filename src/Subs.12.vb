@@ -261,10 +261,10 @@ Partial Module Subs
         Dim diff As Long
         diff = elapsed_minutes(IntStartDate, v_date)
         Dim q As Single
-        ' Rounds up. For example, 125 minutes with 60-minute intervals gives 2.08, which becomes 3
-        ' periods.
+        ' Rounds up, with one more period when the last record falls on an interval's end. For
+        ' example, 125 or 120 minutes with 60-minute intervals gives 3 periods.
         q = diff / IntMinutes
-        If q > Int(diff / IntMinutes) Then
+        If q >= Int(diff / IntMinutes) Then
             numperiods = Int(diff / IntMinutes) + 1
         Else
             numperiods = Int(diff / IntMinutes)
@@ -366,10 +366,10 @@ Partial Module Subs
 
         JulDay = Julian_days(startline.Month) + startline.Day
 
-        If startline.Year Mod 4 = 0 And startline.Month >= 3 Then
-            JulDay = JulDay + 1
+        If startline.Year Mod 4 = 0 Then
+            If startline.Month >= 3 Then JulDay = JulDay + 1
             Account_For_Leap = 366
-            For idx = 3 To 12
+            For idx = 2 To 12
                 md(idx) = md(idx) + 1
             Next idx
 

@@ -53,7 +53,7 @@ Partial Module Subs
         total_hours = CInt(total_hours * 1000)
         total_hours = total_hours / 1000
 
-        time_str = total_hours
+        time_str = Trim(Str(total_hours))
 
         ' The record holds the date, four zero fields, the decimal hours, one zero field, then
         ' index1.

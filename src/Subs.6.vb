@@ -36,9 +36,10 @@ Partial Module Subs
 			UsrDty = CStr(precs(1).Month) & "/" & CStr(precs(1).Day) & "/" & CStr(precs(1).Year)
 			StartDate = DateTime.Parse(UsrDty, mycult)
 			EndDate = Start_Stop(1)
+			FileClose(tt)
 		End If
 		
-		If FirstRec_opt = 1 Then
+		If FirstRec_opt = 1 And DateDiff(DateInterval.Day, EndDate, StartDate) > 0 Then
 			If Len(Trim(EndDate.Day)) = 1 Then
 				TmStmp = "0" & CStr(EndDate.Day) & " "
 			Else
@@ -65,9 +66,9 @@ Partial Module Subs
 			
 			' The first zero row is Start_Stop(1) itself. The loop adds days until the day before
 			' the first record. With Start_Stop(1) on Jan 1 and the first record on Jan 5, the
-			' rows are Jan 1 to Jan 4.
+			' rows are Jan 1 to Jan 4; with both on one day there are none.
 			i = 1
-			Do 
+			Do While DateDiff(DateInterval.Day, EndDate, StartDate) > i
 				curdate = DateAdd(DateInterval.Day, CDbl(i), EndDate)
 				If Len(Trim(curdate.Day)) = 1 Then
 					TmStmp = "0" & CStr(curdate.Day) & " "
@@ -86,7 +87,7 @@ Partial Module Subs
 				End If
 				PrintLine(Outfile, TmStmp & "   " & LSet("0", 8) & LSet("0", 8) & LSet("0", 8) & LSet("0", 8))
 				i = i + 1
-			Loop Until DateDiff(DateInterval.Day, curdate, StartDate) <= 1
+			Loop
 			
 		End If
 		

@@ -61,22 +61,22 @@ Partial Module Subs
         PrintLine(da_fnum, "[Gauge Elevation]")
 
         Dim ii2 As Object
-        ' The Do loop always runs its body once, so at least two zero rows are written. It stops
-        ' after writing the day before prev_date.
-        If SWAT_StartOption = 1 Or FirstRec_opt = 1 Then
+        ' Zero rows run from the start date through the day before prev_date, and none are
+        ' written when the start date is not before prev_date.
+        If (SWAT_StartOption = 1 Or FirstRec_opt = 1) And DateDiff(DateInterval.Day, SWAT_StartDate, prev_date) > 0 Then
             ' RSet pads to a fixed width, e.g. March 7, 2001 becomes " 3/ 7/2001".
             tmp_string = RSet(CStr(SWAT_StartDate.Month), 2) & "/" & RSet(CStr(SWAT_StartDate.Day), 2) & "/" & RSet(CStr(SWAT_StartDate.Year), 4)
             PrintLine(da_fnum, tmp_string & "   0")
             ii2 = 1
 
-            Do
+            Do While DateDiff(DateInterval.Day, SWAT_StartDate, prev_date) > ii2
                 new_dateObj = DateAdd(DateInterval.Day, ii2, SWAT_StartDate)
 
                 tmp_string = RSet(CStr(new_dateObj.Month), 2) & "/" & RSet(CStr(new_dateObj.Day), 2) & "/" & RSet(CStr(new_dateObj.Year), 4)
                 PrintLine(da_fnum, tmp_string & "   0")
                 ii2 = ii2 + 1
 
-            Loop Until DateDiff(DateInterval.Day, new_dateObj, prev_date) <= 1
+            Loop
 
         End If
 

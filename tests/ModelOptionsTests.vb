@@ -17,6 +17,13 @@ Public Class ModelOptionsTests
         Assert.Matches("^04 07 01   0\.80 ", rows(125))
         Assert.Equal("02 03 01   0       0       0       0", rows(1).TrimEnd())
         Assert.Equal(3, rows.Where(Function(r) Not r.EndsWith("   0       0       0       0       ")).Count())
+
+        ' With the first-record option the first record is dropped and its day written once.
+        RIST.FileTypeData(1, 16) = 1
+        Press(f.cmdProcessData)
+        rows = File.ReadAllLines(f._txtOutputFile_1.Text).Skip(3).ToList()
+        Assert.Equal(126, rows.Count)
+        Assert.Matches("^01 03 01   0\.60 ", rows(0))
     End Sub
 
     <Fact>
@@ -38,6 +45,24 @@ Public Class ModelOptionsTests
         Assert.Equal(" 3/11/2001   -99.0", rows(13))
         Assert.Equal(" 3/20/2001   0.20", rows(22))
         Assert.Equal(" 7/ 4/2001   0.80", rows.Last())
+
+        ' A start day on the first storm's day adds no zero row for it.
+        f._cmdOutputOptions_3.PerformClick()
+        f.DateTimePicker1.Value = #3/1/2001#
+        f.cmd_SWAT_OK.PerformClick()
+        Press(f.cmdProcessData)
+        rows = File.ReadAllLines(f._txtOutputFile_3.Text).Skip(5).ToList()
+        Assert.Equal({" 3/ 1/2001   -99.0", " 3/ 2/2001   0"}, rows.Take(2))
+        Assert.Equal(126, rows.Count)
+
+        ' Storms before 1930 keep their century.
+        f.txtFileDirName.Text = TempFile(RusleTests.ThreeStorms.Select(Function(r) r.Replace("2001", "1925")).ToArray())
+        f._cmdOutputOptions_3.PerformClick()
+        f._optStartDay_0.Checked = True
+        f.cmd_SWAT_OK.PerformClick()
+        Press(f.cmdProcessData)
+        rows = File.ReadAllLines(f._txtOutputFile_3.Text).Skip(5).ToList()
+        Assert.Equal({" 3/ 1/1925   0.70", " 7/ 4/1925   0.80"}, {rows.First(), rows.Last()})
     End Sub
 
     <Fact>

@@ -24,6 +24,19 @@ Public Class OtherOutputTests
     End Sub
 
     <Fact>
+    Public Sub PeakAfterMidnightOfLeapFebruary28IsOnFebruary29()
+        RusleTests.SetUp({"2,28,2004,23,50,0,0.05", "2,28,2004,23,55,0,0.05", "2,29,2004,0,5,0,0.40", "2,29,2004,0,10,0,0.05"}, 2)
+        Dim f = MainForm()
+        f._cmdOutputOptions_2.PerformClick()
+        f._optOtherOutput_3.Checked = True
+        f.cmd_other_OK.PerformClick()
+        Press(f.cmdProcessData)
+        Dim row = File.ReadAllLines(f._txtOutputFile_2.Text)(2)
+        Assert.Contains("2/29/2004", row)
+        Assert.DoesNotContain("3/1/2004", row)
+    End Sub
+
+    <Fact>
     Public Sub FixedIntervalTotalsStartAtChosenTime()
         RusleTests.SetUp(OneStorm, 2)
         Dim f = MainForm()
