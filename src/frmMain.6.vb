@@ -24,6 +24,7 @@ Partial Friend Class frmMain
         Dim GaugeName As Object
         Dim DelGaugeName As Object
         Dim FileTypeRec As iniTypes.FileType
+        Dim RISTdefaults As iniTypes.RISTDefaults
 
         ' At least one gauge definition must remain, so the last one cannot be deleted.
         If NumFileTypes = 1 Then
@@ -74,6 +75,15 @@ Partial Friend Class frmMain
             VB.Kill(Gauge_file)
             FileCopy(Gauge_file_tmp, Gauge_file)
             VB.Kill(Gauge_file_tmp)
+
+            ' A default gauge stored after the deleted one moves down a record with it.
+            fn = FreeFile()
+            FileOpen(fn, INIFile, OpenMode.Random)
+            FileGet(fn, RISTdefaults, 1)
+            If NewGaugeNum < RISTdefaults.DefFileType Then RISTdefaults.DefFileType = RISTdefaults.DefFileType - 1
+            FilePut(fn, RISTdefaults, 1)
+            FileClose(fn)
+            DefFileType = RISTdefaults.DefFileType
 
         End If
 
@@ -206,6 +216,8 @@ Partial Friend Class frmMain
                     Txt_Other_2.Text = VB.Chr(FileTypeRec.delim_other_chr)
                     Txt_Asc_2.Text = FileTypeRec.delim_other_chr
                     Txt_Other_2.Enabled = True
+                    Txt_Other_2.Visible = True
+                    Txt_Asc_2.Visible = True
                     Label11.Visible = True
                 Else
                     Txt_Other_2.Text = ""

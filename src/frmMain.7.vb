@@ -172,15 +172,13 @@ Partial Friend Class frmMain
         OpenFileDialog1.InitialDirectory = GlobalVars.DefaultOutputDir
 
         ' Any error from here to the end of the method jumps to NoFileSelected and is dropped
-        ' silently. If the dialog is cancelled, FileName stays empty, so the output file and its
-        ' text box are set to empty. Path.GetDirectoryName("") then raises, and the jump leaves
-        ' DefaultOutputDir unchanged.
+        ' silently. A cancelled dialog leaves the output file and DefaultOutputDir as they were.
         On Error GoTo NoFileSelected
 
 
 
         'updated code
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         GlobalVars.rusle_out_file = OpenFileDialog1.FileName.ToString()
         _txtOutputFile_0.Text = GlobalVars.rusle_out_file
         ' The trailing backslash is appended, so "C:\data\out.txt" gives "C:\data\".

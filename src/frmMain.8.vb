@@ -124,13 +124,13 @@ Partial Friend Class frmMain
 				Exit Sub
 			End If
 		End If
-		If Len(_txtOutputFile_3.Text) = 0 And _chkOutputFormat_3.CheckState = 1 Then
+		If Len(Trim(_txtOutputFile_3.Text)) = 0 And _chkOutputFormat_3.CheckState = 1 Then
 			MsgBox("Enter a SWAT output file.", 48)
 			Exit Sub
 		ElseIf _chkOutputFormat_3.CheckState = 1 Then 
 			out_filenames(3) = Trim(_txtOutputFile_3.Text)
 		End If
-		If Len(_txtOutputFile_4.Text) = 0 And _chkOutputFormat_4.CheckState = 1 Then
+		If Len(Trim(_txtOutputFile_4.Text)) = 0 And _chkOutputFormat_4.CheckState = 1 Then
 			MsgBox("Enter an AnnAGNPS output file.", 48)
 			Exit Sub
 		ElseIf _chkOutputFormat_4.CheckState = 1 Then 
@@ -597,7 +597,6 @@ Partial Friend Class frmMain
 		End If
 		If _chkOutputFormat_4.CheckState = 1 Then
 			AnnAGNPS_DailyPrecip(A_sims)
-			ProgressBar1.Value = 0
 			ProgressBar1.Value = ProgressBar1.Value + ((10 / 10) * (120 / Models))
 			StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 			Me.Refresh()

@@ -18,6 +18,20 @@ Public Class GaugeTests
         Return f
     End Function
 
+    ''' <summary>
+    ''' Adds a fixed-column gauge whose date and time parts all read the first two columns.
+    ''' </summary>
+    Private Shared Function NewFixedGauge(ByVal name As String) As RIST.frmMain
+        Dim f = NewGauge(name)
+        f.txt_NewG_Month_1st_col.Text = "1" : f.txt_NewG_Month_cols.Text = "2"
+        For Each part In {"Day", "Year", "Hour", "Min"}
+            f.NewGBox.Controls("txt_NewG_" & part & "_1st_col").Text = "1"
+            f.NewGBox.Controls("txt_NewG_" & part & "_cols").Text = "2"
+        Next
+        f.cmd_NewG_Finished.PerformClick()
+        Return f
+    End Function
+
     <Fact>
     Public Sub NewDelimitedGaugeProcessesTheFileItDescribes()
         Dim f = NewGauge("SEMI")
@@ -69,23 +83,43 @@ Public Class GaugeTests
         Press(f.cmdProcessData)
         ' The second value column holds twice the first.
         Assert.Contains("03/01/2001    1.40      0.83", File.ReadAllText(outp))
+
+        ' A delimited gauge edited after the fixed one shows its own other delimiter.
+        f = NewGauge("PIPE")
+        f.RadioButton4.PerformClick()
+        f.Chk_Other_1.Checked = True
+        f.Txt_Other_1.Text = "|"
+        f.txt_NewG_Month_1st_col.Text = "1" : f.txt_NewG_Day_1st_col.Text = "2" : f.txt_NewG_Year_1st_col.Text = "3"
+        f.txt_NewG_Hour_1st_col.Text = "4" : f.txt_NewG_Min_1st_col.Text = "5"
+        f.cmd_NewG_Finished.PerformClick()
+        f.cboInputFileType.SelectedIndex = 1
+        f.cmdEditGauge.PerformClick()
+        f.cmd_ExG_Cancel.PerformClick()
+        f.cboInputFileType.SelectedIndex = 2
+        f.cmdEditGauge.PerformClick()
+        Assert.True(f.Chk_Other_2.Checked And f.Txt_Other_2.Visible And f.Txt_Asc_2.Visible)
+        Assert.Equal("124", f.Txt_Asc_2.Text)
     End Sub
 
     <Fact>
     Public Sub DeletedGaugeIsGoneAfterFreshLoad()
-        Dim f = NewGauge("GONE")
-        f.txt_NewG_Month_1st_col.Text = "1" : f.txt_NewG_Month_cols.Text = "2"
-        For Each part In {"Day", "Year", "Hour", "Min"}
-            f.NewGBox.Controls("txt_NewG_" & part & "_1st_col").Text = "1"
-            f.NewGBox.Controls("txt_NewG_" & part & "_cols").Text = "2"
-        Next
-        f.cmd_NewG_Finished.PerformClick()
+        Dim f = NewFixedGauge("GONE")
         Restart()
         Assert.Equal({"CSV", "GONE"}, MainForm().cboInputFileType.Items.Cast(Of String))
         MainForm().cboInputFileType.SelectedIndex = 0
         Press(MainForm().cmdDelGauge, "Yes")
         Restart()
         Assert.Equal({"GONE"}, MainForm().cboInputFileType.Items.Cast(Of String))
+
+        ' The default gauge stays the default when a gauge before it is deleted.
+        NewFixedGauge("KEEP")
+        f = NewFixedGauge("MINE")
+        Press(f.Cmd_Save_Current)
+        f.cboInputFileType.SelectedIndex = 0
+        Press(f.cmdDelGauge, "Yes")
+        Assert.Equal("MINE", f.cboInputFileType.Text)
+        Restart()
+        Assert.Equal("MINE", MainForm().cboInputFileType.Text)
     End Sub
 
     <Fact>
