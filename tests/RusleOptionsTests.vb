@@ -47,6 +47,13 @@ Public Class RusleOptionsTests
         Press(f.cmdProcessData)
         Assert.DoesNotContain("03/01/2001", File.ReadAllText(outp))
         Assert.Equal({"07/04/2001"}, File.ReadAllLines(csv).Skip(1).Select(Function(l) l.Substring(0, 10)))
+
+        ' The intensity threshold reads the chosen 30-minute column in both: 1.00 in/hr on 3/1.
+        f.Chk_Prec_RUSLE.Checked = False : f.Chk_DUR_RUSLE.Checked = False
+        f.Chk_Intens_RUSLE.Checked = True : f.Txt_Intens_RUSLE.Text = "1.2"
+        Press(f.cmdProcessData)
+        Assert.DoesNotContain("03/01/2001", File.ReadAllText(outp))
+        Assert.Equal({"07/04/2001"}, File.ReadAllLines(csv).Skip(1).Select(Function(l) l.Substring(0, 10)))
     End Sub
 
     <Fact>
