@@ -84,7 +84,7 @@ Public Class GaugeTests
         ' The second value column holds twice the first.
         Assert.Contains("03/01/2001    1.40      0.83", File.ReadAllText(outp))
 
-        ' A delimited gauge edited after the fixed one shows its own other delimiter.
+        ' A delimited gauge edited after the comma one shows its own delimiter and no other.
         f = NewGauge("PIPE")
         f.RadioButton4.PerformClick()
         f.Chk_Other_1.Checked = True
@@ -92,12 +92,12 @@ Public Class GaugeTests
         f.txt_NewG_Month_1st_col.Text = "1" : f.txt_NewG_Day_1st_col.Text = "2" : f.txt_NewG_Year_1st_col.Text = "3"
         f.txt_NewG_Hour_1st_col.Text = "4" : f.txt_NewG_Min_1st_col.Text = "5"
         f.cmd_NewG_Finished.PerformClick()
-        f.cboInputFileType.SelectedIndex = 1
+        f.cboInputFileType.SelectedIndex = 0
         f.cmdEditGauge.PerformClick()
         f.cmd_ExG_Cancel.PerformClick()
         f.cboInputFileType.SelectedIndex = 2
         f.cmdEditGauge.PerformClick()
-        Assert.True(f.Chk_Other_2.Checked And f.Txt_Other_2.Visible And f.Txt_Asc_2.Visible)
+        Assert.True(f.Chk_Other_2.Checked And f.Txt_Other_2.Visible And f.Txt_Asc_2.Visible And Not f.Chk_Comma_2.Checked)
         Assert.Equal("124", f.Txt_Asc_2.Text)
     End Sub
 
