@@ -370,7 +370,7 @@ Partial Module Subs
 
                             For k1 = tf1(j1) To tf2(j1)
                                 ' The last block is still divided by the whole scan interval below.
-                                If k1 <= UBound(precip_minutes) Then total_prec(j1) = total_prec(j1) + precip_minutes(k1)
+                                total_prec(j1) = total_prec(j1) + precip_minutes(k1)
                             Next
                             ' y is the block's mean depth per minute.
                             y(j1) = total_prec(j1) / dt(j1)
@@ -478,10 +478,7 @@ Partial Module Subs
                                 End If
                             Else
                                 For i2 = tf1(j2) To tf2(j2)
-                                    'insure only put in minutes not in scan intervals.
-                                    If i2 <= UBound(precip_minutes) Then
-                                        precip_minutes(i2) = 0
-                                    End If
+                                    precip_minutes(i2) = 0
                                 Next
                             End If
                         Next
