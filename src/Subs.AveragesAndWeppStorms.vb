@@ -123,8 +123,6 @@ Partial Module Subs
         Dim rec() As GlobalVars.LineofData
         Dim rec_last_end() As GlobalVars.LineofData
         Dim rec_2 As GlobalVars.LineofData = Nothing
-        Dim rec_3 As GlobalVars.LineofData = Nothing
-        Dim rec_unknown As GlobalVars.LineofData = Nothing
         Dim StormDuration(1) As Single
         Dim StormPrecip(1) As Single
         Dim stormrec_count(1) As Short

@@ -1,6 +1,5 @@
 Imports RIST.DataTypes
 Imports RIST.GlobalVars
-Imports RIST.GraphGlobals
 Imports RIST.iniTypes
 Imports RIST.Consts
 Imports RIST.functions

@@ -34,7 +34,6 @@ Partial Module Subs
         Dim keep_numstorms As Object = Nothing
         Dim minutes As Object
         Dim end_line As Object
-        Dim prev_intense As Single
         Dim tot_intense As Double
         Dim num_minutes As Single
         Dim max_intense As MaxIntensity()
@@ -50,7 +49,6 @@ Partial Module Subs
         Dim tot_mins_for_intense As Integer
         Dim summary_file As Int32
         Dim output_line As String
-        Dim newline As LineofData
         Dim outfile As Integer
         Dim interval_duration As Integer
         Dim intense As Double
@@ -62,7 +60,6 @@ Partial Module Subs
         Dim j1 As Integer
         Dim j2 As Integer
         Dim k1 As Integer
-        Dim i1 As Integer
         Dim i2 As Integer
         Dim partial_prev_min As Single
         Dim partial_following_min1 As Single
@@ -100,8 +97,6 @@ Partial Module Subs
         ReDim max_intense(NumStorms)
         ReDim intensity_90dates(NumStorms, 1)
         minutes = New LineofData
-        newline = New LineofData
-        prev_intense = -ScanInterval
 
         'set up storm minute by minute precipitation output file for plotting
         If minute_output = True Then
@@ -338,7 +333,6 @@ Partial Module Subs
                         ' Tip-retriever logs only resolve whole scan intervals. Minutes are
                         ' regrouped into blocks of CInt(ScanInterval) and each block's total is
                         ' redistributed as a shaped curve instead of a flat rate.
-                        i1 = 0
                         num_scan_min_steps_orig = UBound(precip_minutes)
 
                         ' The number of blocks is the ceiling of the minute count over the scan

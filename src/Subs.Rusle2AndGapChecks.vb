@@ -119,8 +119,6 @@ Partial Module Subs
         Dim mth_last As Integer
         Dim day_1st As Integer
         Dim day_last As Integer
-        Dim mth_1st_days As Integer
-        Dim mth_last_days As Integer
         Dim ix As Integer
         Dim yr As Integer
         Dim index As Integer
@@ -297,11 +295,8 @@ L0:
         '--------------------------------------------------------------------------------
         Dim i As Integer
         Dim k As Integer
-        Dim tmp As String
         Dim outstring As String
         Dim tstring1 As String
-
-        tmp = ""
 
         outstring = ""
 
@@ -330,7 +325,6 @@ L0:
         Dim tstring2 As String
         Dim ix As Integer
         Dim UB As Integer
-        Dim day As Integer
         Dim day_ix As Integer
         With storm1
             tstring1 = date2string(.EndYear, .EndMonth, .EndDay, .EndHours, .EndMinutes, .EndSeconds)
@@ -363,12 +357,10 @@ L0:
         ' Find precip data gaps that end before the storm starts
         '------------------------------------------------------------------
         Dim strtime As String
-        Dim endtime As String
         Dim tstring1 As String
         Dim tstring2 As String
         Dim ix As Integer
         Dim UB As Integer
-        Dim day As Integer
         Dim day_ix As Integer
         With storm1
             tstring1 = date2string(.StartYear, .StartMonth, .StartDay, .StartHours, .StartMinutes, .StartSeconds)

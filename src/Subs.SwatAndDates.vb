@@ -5,8 +5,6 @@ Imports Microsoft.VisualBasic
 Imports VB = Microsoft.VisualBasic
 Imports System
 Imports System.Math
-Imports System.Drawing.Printing
-Imports VB6 = Microsoft
 
 Partial Module Subs
 

@@ -16,12 +16,8 @@ Partial Module Subs
         Dim IPeakVec As Object
         ReDim Tp_Ip(2, NumWEPPStorms)
         Dim Ipk_WPP(NumWEPPStorms), Tp_vec_WPP(NumWEPPStorms), DurationVec(NumWEPPStorms), IHalfVec(NumWEPPStorms) As Single
-        Dim endline, startline, pkperiodline As LineofData
         Dim i, j As Integer
         Dim y As Short
-        startline = New LineofData
-        endline = New LineofData
-        pkperiodline = New LineofData
 
 
         For i = 1 To NumWEPPStorms
@@ -205,7 +201,6 @@ Partial Module Subs
         IntStartDate = FixedIntStartDate
         Dim fields() As String
         Dim infile As Integer
-        Dim tip_val As Single
         Dim in_string As String
         Dim line_no As Long
         Dim v_date As Date
@@ -292,9 +287,6 @@ Partial Module Subs
             Loop Until line_no = discard_lines_thru - 1
         End If
 
-        tip_val = 0
-        Dim j As Long
-        j = 1
         Do While Not EOF(infile)
             ReDim fields(7)
             in_string = LineInput(infile)

@@ -9,7 +9,6 @@ Partial Module Subs
         Dim StartJulDay, EndJulDay As Short
         Dim Startmin, Endmin, min_Diff As Object
         Dim i, storm_yrs As Object
-        Dim Yrdiff, end_storm, beg_storm As Short
 
         EndJulDay = Julian_days(EndTime.Month) + EndTime.Day
         ' Every year divisible by 4 counts as a leap year here.
@@ -68,7 +67,7 @@ Partial Module Subs
     End Function
 
     Function Start_Time(ByRef StartTime As Object, ByVal beg_mins As Object) As Storm
-        Dim Bdate, datestring As String
+        Dim datestring As String
         Dim StormTime As Date
         Dim MyStorm As Storm
         ' Negated so AddMinutes moves the start earlier.
@@ -126,14 +125,9 @@ Partial Module Subs
     End Function
 
     Sub Get_RUSLE_Storm_Data(ByRef InputFileName As Object, ByRef StormData() As Storm)
-        Dim TipPrecip As Decimal
-        Dim StormStartRec As Short
-
-        Dim EndLine, StartLine As LineofData()
-        Dim indexing, StormNum, LinesofData, io_num As Short
-        Dim i, j, lineindex, LineCount As Integer
-        Dim StormPrecip(), ScanIntervalHour As Single
-        Dim tmpLine1, tmpLine2, tmpLine3, tmpLine4 As LineofData
+        Dim indexing, StormNum As Short
+        Dim i, j As Integer
+        Dim tmpLine1, tmpLine2 As LineofData
 
         Dim StormLinesofData() As Integer
 
@@ -143,15 +137,12 @@ Partial Module Subs
         Dim StormLinesofDataTemp() As Integer
 
         Dim storm_min_dur, storm_precip As Object
-        Dim LineTime(1) As LineofData
 
-        io_num = CShort(FreeFile())
         DataError = False : NumStorms = 0
         indexing = 0
         For i = 1 To stormrecs
 
             tmpLine2 = precs(i)
-            lineindex = i
 
             If indexing = 0 Then
 
@@ -331,12 +322,10 @@ Partial Module Subs
             ' minutes, so start, end and duration stay consistent.
             If ScanInterval > 0 Then
                 storm_min_dur = storm_min_dur + ScanInterval
-                ScanIntervalHour = ScanInterval
-                StormData(StormNum) = Start_Time(StormData(StormNum), ScanIntervalHour)
+                StormData(StormNum) = Start_Time(StormData(StormNum), ScanInterval)
             ElseIf (ReadGauge = 0 Or (ReadGauge = 1 And precs(StormData(StormNum).Start_ix).Gauge <> 0)) Then
                 storm_min_dur = storm_min_dur + 5
-                ScanIntervalHour = 5
-                StormData(StormNum) = Start_Time(StormData(StormNum), ScanIntervalHour)
+                StormData(StormNum) = Start_Time(StormData(StormNum), 5)
             End If
 
 
