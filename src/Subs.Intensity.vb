@@ -42,7 +42,6 @@ Partial Module Subs
         Dim num_scan_min_steps As Integer
         Dim num_scan_min_steps_orig As Integer
         Dim num_scan_steps As Integer
-        Dim intensity_90dates As Single(,)
         Dim num_scan_steps_30min_int As Integer
         Dim key_date As Integer
         Dim peak_seconds As Integer
@@ -78,7 +77,6 @@ Partial Module Subs
         Dim yj_half2 As Single
         Dim t_aster As Double
         Dim c_aster As Single
-        Dim I_aster As Integer
         Dim peak As Single
         Dim j2_subscr As Integer
         Dim begin_time As DateTime
@@ -92,10 +90,8 @@ Partial Module Subs
             NumStorms = NumWEPPStorms
         End If
 
-        outfile = FreeFile()
         i2 = 0
         ReDim max_intense(NumStorms)
-        ReDim intensity_90dates(NumStorms, 1)
         minutes = New LineofData
 
         'set up storm minute by minute precipitation output file for plotting
@@ -405,7 +401,6 @@ Partial Module Subs
                                         ' Example: tf1 = 16, dt = 15, t_aster = 1/3 gives 20, so
                                         ' minutes 16-20 rise and 21-30 fall.
                                         c_aster = tf1(j2) + t_aster * dt(j2) - 1
-                                        I_aster = CInt(t_aster)
 
                                         ' The peak height keeps the block's mean at y: (edge1 +
                                         ' peak)/2 * t + (peak + edge2)/2 * (1 - t) = y. With the
@@ -450,7 +445,6 @@ Partial Module Subs
                                             ' runs from one edge through y at c_aster to the other
                                             ' edge.
                                             c_aster = tf1(j2) + t_aster * dt(j2) - 1
-                                            I_aster = CInt(t_aster)
 
                                             j2_subscr = 1
 
@@ -587,13 +581,6 @@ Partial Module Subs
 
                     max_intense(i).collapse_duration = max_colapse
                     max_intense(i).duration = end_time
-
-
-                    If OutputUnits = 0 And max_intense(i).Intensity > 3 And EnergyEquation = 1 Then
-                        intensity_90dates(i, 1) = 3
-                    ElseIf OutputUnits = 1 And max_intense(i).Intensity > 76.2 And EnergyEquation = 1 Then
-                        intensity_90dates(i, 1) = 76.2
-                    End If
 
                     ' If no window produced depth, the storm's mean rate per hour is used instead.
                     If max_intense(i).Intensity = 0 Then

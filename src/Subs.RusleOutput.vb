@@ -9,14 +9,8 @@ Partial Module Subs
 
         Dim i As Integer, j As String, k As String, l As Integer
         Dim c As Integer
-        Dim outp_unit_conv As Single, sums() As Single
+        Dim sums() As Single
         Dim period As Object
-
-        If OutputUnits = 0 Then
-            outp_unit_conv = 0.95
-        ElseIf OutputUnits = 1 Then
-            outp_unit_conv = 24.1
-        End If
 
         Dim gap_ids() As Integer
 

@@ -24,7 +24,7 @@ Partial Module Subs
         Dim FN
 
         If Annag_Clim_Station = 1 Then
-            Dim datestr As String = "5.50"
+            Dim version_str As String = "5.50"
 
             If Clim_Station_File = "" Then _
             Clim_Station_File = IO.Path.GetDirectoryName(frmMain._txtOutputFile_4.Text) & "\climate_station.csv"
@@ -36,7 +36,7 @@ Partial Module Subs
 
             PrintLine(FN, "Version,Input_Units_Code,Climate_Station_Name,Beginning_Climate_Date,Ending_Climate_Date,Latitude,Longitude,Elevation,Temperature_Lapse_Rate,Precipitation_N,Global Storm Type ID,1st Elevation Difference,1st Elevation Rain Factor,2nd Elevation Difference,2nd Elevation Rain Factor,2 Yr 24 hr Precipitation,Calibration or Areal Correction Coefficient,Calibration or Areal Correction Exponent,Minimum Interception Evaporation,Maximum Interception Evaporation,Winter Storm Type ID,Spring Storm Type ID,Summer Storm Type ID, Autumn Storm Type ID")
 
-            clim_rec = datestr & "," & Str(OutputUnits) & "," & clim_station_desc & ",,,,,,,,,,,,,,,,,,,,,"
+            clim_rec = version_str & "," & Str(OutputUnits) & "," & clim_station_desc & ",,,,,,,,,,,,,,,,,,,,,"
             PrintLine(FN, clim_rec)
 
             FileClose(FN)

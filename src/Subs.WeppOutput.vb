@@ -11,7 +11,7 @@ Partial Module Subs
 	Public Sub Write_WEPP_Output(ByRef WEPPStormData As Object, ByRef WEPP_Tp_Ip As Object)
 		
 		Dim i As Object
-		Dim UsrDty As Object
+		Dim datestr As Object
 		Dim curdate, StartDate, EndDate As Date
 		Dim TmStmp As String
 		Dim Outfile As Integer
@@ -33,8 +33,8 @@ Partial Module Subs
 			tt = FreeFile
 			FileOpen(tt, InputFileName, OpenMode.Input)
 			' The text is month/day/year, so mycult must read the month first.
-			UsrDty = CStr(precs(1).Month) & "/" & CStr(precs(1).Day) & "/" & CStr(precs(1).Year)
-			StartDate = DateTime.Parse(UsrDty, mycult)
+			datestr = CStr(precs(1).Month) & "/" & CStr(precs(1).Day) & "/" & CStr(precs(1).Year)
+			StartDate = DateTime.Parse(datestr, mycult)
 			EndDate = Start_Stop(1)
 			FileClose(tt)
 		End If

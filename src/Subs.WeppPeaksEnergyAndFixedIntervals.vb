@@ -332,8 +332,8 @@ Partial Module Subs
                     ByRef pk_hour As Integer, ByRef pk_mins As Integer, ByRef pk_secs As Integer)
 
         'finds the update of julian dates.
-        Dim Account_For_Leap As Integer
-        Account_For_Leap = 365
+        Dim days_in_year As Integer
+        days_in_year = 365
 
         ' md holds the cumulative days at the end of each month in a common year.
         Dim md(12) As Short
@@ -360,7 +360,7 @@ Partial Module Subs
 
         If startline.Year Mod 4 = 0 Then
             If startline.Month >= 3 Then JulDay = JulDay + 1
-            Account_For_Leap = 366
+            days_in_year = 366
             For idx = 2 To 12
                 md(idx) = md(idx) + 1
             Next idx
@@ -383,10 +383,10 @@ Partial Module Subs
                 dayadd = 1
                 newmin = newmin - 1440
             End If
-            If JulDay + dayadd > Account_For_Leap Then 'this means the new date is next year
+            If JulDay + dayadd > days_in_year Then 'this means the new date is next year
                 pk_year = startline.Year + 1
                 pk_mon = 1
-                pk_day = JulDay + dayadd - Account_For_Leap
+                pk_day = JulDay + dayadd - days_in_year
                 pk_hour = Int(newmin / 60)
                 pk_mins = newmin Mod 60
                 pk_secs = newsec
@@ -418,13 +418,6 @@ Partial Module Subs
             pk_hour = Int(newmin / 60)
             pk_mins = newmin Mod 60
             pk_secs = newsec
-        End If
-
-
-        JulDay = Julian_days(CInt(pk_mon)) + CInt(pk_day)
-
-        If pk_year Mod 4 = 0 And pk_mon >= 3 Then
-            JulDay = JulDay + 1
         End If
 
     End Sub
