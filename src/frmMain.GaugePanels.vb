@@ -62,7 +62,7 @@ Partial Friend Class frmMain
         Dim preview_flags(0) As Short
 
         If Not IO.File.Exists(txtFileDirName.Text) Then
-            MsgBox("Enter an input file on the Input Options tab to preview.", 48)
+            MsgBox("Enter an input file on the Input Options tab to preview.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         For i = 0 To 6
@@ -112,7 +112,7 @@ Partial Friend Class frmMain
         rec = New iniTypes.FileType
         rec.Name = Trim(box.Controls("txt_" & p & "_FileTypeName").Text)
         If Len(rec.Name) < 1 Or Len(rec.Name) > 8 Then
-            MsgBox("The gauge name must have 1 to 8 characters.", 48)
+            MsgBox("The gauge name must have 1 to 8 characters.", MsgBoxStyle.Exclamation)
             Return False
         End If
         ' Seconds and gauge may be left blank; every other position must be given.
@@ -120,25 +120,25 @@ Partial Friend Class frmMain
             v = Trim(box.Controls("txt_" & p & "_" & parts(i \ 2) & IIf(i Mod 2 = 0, "_1st_col", "_cols")).Text)
             If v = "" And (i >= 10 Or (delimited And i Mod 2 = 1)) Then v = "0"
             If Not IsNumeric(v) OrElse Val(v) <> Int(Val(v)) OrElse Val(v) < 0 OrElse (Val(v) = 0 And i < 10 And Not (delimited And i Mod 2 = 1)) Then
-                MsgBox("The " & LCase(parts(i \ 2)) & IIf(delimited, " field number", IIf(i Mod 2 = 0, " beginning column", " number of columns")) & " must be a whole number.", 48)
+                MsgBox("The " & LCase(parts(i \ 2)) & IIf(delimited, " field number", IIf(i Mod 2 = 0, " beginning column", " number of columns")) & " must be a whole number.", MsgBoxStyle.Exclamation)
                 Return False
             End If
             cols(i) = Val(v)
         Next
         If Not IsNumeric(box.Controls("txt_" & p & "_TipVal").Text) Then
-            MsgBox("The gauge tip value must be a number.", 48)
+            MsgBox("The gauge tip value must be a number.", MsgBoxStyle.Exclamation)
             Return False
         End If
         v = Trim(box.Controls("txt_" & p & "_HeaderRec").Text)
         If Not IsNumeric(v) OrElse Val(v) <> Int(Val(v)) OrElse Val(v) < 0 Then
-            MsgBox("The number of header records must be a whole number.", 48)
+            MsgBox("The number of header records must be a whole number.", MsgBoxStyle.Exclamation)
             Return False
         End If
         rec.HeaderRec = Val(v)
         v = Trim(box.Controls("txt_" & p & "_ScanInterval").Text)
         If v = "" Then v = "0"
         If Not IsNumeric(v) Then
-            MsgBox("The scan interval must be a number.", 48)
+            MsgBox("The scan interval must be a number.", MsgBoxStyle.Exclamation)
             Return False
         End If
         rec.ScanInterval = Val(v)

@@ -63,7 +63,7 @@ Partial Friend Class frmMain
 		End If
 		
 		If Len(txtFileDirName.Text) = 0 Then
-			MsgBox("Enter an input file.", 48)
+			MsgBox("Enter an input file.", MsgBoxStyle.Exclamation)
 			Exit Sub
 		Else
 			' Slot 7 holds the input file so that the collision checks can compare outputs against
@@ -71,12 +71,12 @@ Partial Friend Class frmMain
 			out_filenames(7) = Trim(txtFileDirName.Text)
 		End If
 		
-		If _chkOutputFormat_0.CheckState = 0 And _chkOutputFormat_1.CheckState = 0 And _chkOutputFormat_2.CheckState = 0 And _chkOutputFormat_3.CheckState = 0 And _chkOutputFormat_4.CheckState = 0 Then
-			MsgBox("An output model must be selected in order to process data.", 48)
+		If _chkOutputFormat_0.CheckState = CheckState.Unchecked And _chkOutputFormat_1.CheckState = CheckState.Unchecked And _chkOutputFormat_2.CheckState = CheckState.Unchecked And _chkOutputFormat_3.CheckState = CheckState.Unchecked And _chkOutputFormat_4.CheckState = CheckState.Unchecked Then
+			MsgBox("An output model must be selected in order to process data.", MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If
 		
-		If _chkOutputFormat_0.CheckState = 1 Then
+		If _chkOutputFormat_0.CheckState = CheckState.Checked Then
 			If ChkBx_AnnAG_RUS.Checked And Len(Trim(Txt_Annag_RUSLE.Text)) > 0 Then
 				Annag_RUS = True
 				out_filenames(6) = Trim(Txt_Annag_RUSLE.Text)
@@ -92,7 +92,7 @@ Partial Friend Class frmMain
 				If Annag_RUS = True And annag_rus_file <> "" Then
 					out_filenames(0) = ""
 				Else
-					MsgBox("Enter a RUSLE output file.", 48)
+					MsgBox("Enter a RUSLE output file.", MsgBoxStyle.Exclamation)
 					Exit Sub
 				End If
 			Else
@@ -104,13 +104,13 @@ Partial Friend Class frmMain
 			out_filenames(6) = ""
 			annag_rus_file = ""
 		End If
-		If Len(Trim(_txtOutputFile_1.Text)) = 0 And _chkOutputFormat_1.CheckState = 1 Then
-			MsgBox("Enter a WEPP output file.", 48)
+		If Len(Trim(_txtOutputFile_1.Text)) = 0 And _chkOutputFormat_1.CheckState = CheckState.Checked Then
+			MsgBox("Enter a WEPP output file.", MsgBoxStyle.Exclamation)
 			Exit Sub
-		ElseIf _chkOutputFormat_1.CheckState = 1 Then 
+		ElseIf _chkOutputFormat_1.CheckState = CheckState.Checked Then 
 			out_filenames(1) = Trim(_txtOutputFile_1.Text)
 		End If
-		If _chkOutputFormat_2.CheckState = 1 Then
+		If _chkOutputFormat_2.CheckState = CheckState.Checked Then
 			If Len(Trim(_txtOutputFile_2.Text)) > 0 Then
 				out_filenames(2) = Trim(_txtOutputFile_2.Text)
 				If minute_output = True And Len(Trim(Txt_Strm_Min_File.Text)) > 0 Then
@@ -120,20 +120,20 @@ Partial Friend Class frmMain
 				skip_other = True
 				out_filenames(5) = Trim(Txt_Strm_Min_File.Text)
 			Else
-				MsgBox("Enter an output file for Other Output.", 48)
+				MsgBox("Enter an output file for Other Output.", MsgBoxStyle.Exclamation)
 				Exit Sub
 			End If
 		End If
-		If Len(Trim(_txtOutputFile_3.Text)) = 0 And _chkOutputFormat_3.CheckState = 1 Then
-			MsgBox("Enter a SWAT output file.", 48)
+		If Len(Trim(_txtOutputFile_3.Text)) = 0 And _chkOutputFormat_3.CheckState = CheckState.Checked Then
+			MsgBox("Enter a SWAT output file.", MsgBoxStyle.Exclamation)
 			Exit Sub
-		ElseIf _chkOutputFormat_3.CheckState = 1 Then 
+		ElseIf _chkOutputFormat_3.CheckState = CheckState.Checked Then 
 			out_filenames(3) = Trim(_txtOutputFile_3.Text)
 		End If
-		If Len(Trim(_txtOutputFile_4.Text)) = 0 And _chkOutputFormat_4.CheckState = 1 Then
-			MsgBox("Enter an AnnAGNPS output file.", 48)
+		If Len(Trim(_txtOutputFile_4.Text)) = 0 And _chkOutputFormat_4.CheckState = CheckState.Checked Then
+			MsgBox("Enter an AnnAGNPS output file.", MsgBoxStyle.Exclamation)
 			Exit Sub
-		ElseIf _chkOutputFormat_4.CheckState = 1 Then 
+		ElseIf _chkOutputFormat_4.CheckState = CheckState.Checked Then 
 			out_filenames(4) = Trim(_txtOutputFile_4.Text)
 		End If
 		
@@ -142,7 +142,7 @@ Partial Friend Class frmMain
 			' 6 are the outputs and slot 7 is the input.
 			If out_filenames(j) = out_filenames(7) Then
 				output_dev = "The output file for " & model_names(j) & " is the same as the input file.  You must correct this before continuing."
-				MsgBox(output_dev, 48)
+				MsgBox(output_dev, MsgBoxStyle.Exclamation)
 				Exit Sub
 			End If
 		Next 
@@ -155,7 +155,7 @@ Partial Friend Class frmMain
 				If (k <> j) And (out_filenames(j) <> vbNullString) And (out_filenames(k) <> vbNullString) Then
 					If out_filenames(j) = out_filenames(k) Then
 						output_dev = "The output file for " & model_names(j) & " is the same as the output file for " & model_names(k) & ".  You must correct this before continuing."
-						MsgBox(output_dev, 48)
+						MsgBox(output_dev, MsgBoxStyle.Exclamation)
 						Exit Sub
 					End If
 				End If
@@ -227,8 +227,8 @@ Partial Friend Class frmMain
 			Exit Sub
 		End If
 		
-		If _chkOutputFormat_0.CheckState = 0 And _chkOutputFormat_1.CheckState = 0 And _chkOutputFormat_2.CheckState = 0 And _chkOutputFormat_3.CheckState = 0 And _chkOutputFormat_4.CheckState = 0 Then
-			MsgBox("An output model must be selected in order to process data.", 48)
+		If _chkOutputFormat_0.CheckState = CheckState.Unchecked And _chkOutputFormat_1.CheckState = CheckState.Unchecked And _chkOutputFormat_2.CheckState = CheckState.Unchecked And _chkOutputFormat_3.CheckState = CheckState.Unchecked And _chkOutputFormat_4.CheckState = CheckState.Unchecked Then
+			MsgBox("An output model must be selected in order to process data.", MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If
 		
@@ -356,16 +356,16 @@ Partial Friend Class frmMain
 		Models = 0 'initialize
 		' Models is at least 1 here because the earlier check exits when no format is checked. The
 		' progress arithmetic below divides by it.
-		If _chkOutputFormat_0.CheckState = 1 Then Models = Models + 1
-		If _chkOutputFormat_1.CheckState = 1 Then Models = Models + 1
-		If _chkOutputFormat_2.CheckState = 1 Then Models = Models + 1
-		If _chkOutputFormat_3.CheckState = 1 Then Models = Models + 1
-		If _chkOutputFormat_4.CheckState = 1 Then Models = Models + 1
+		If _chkOutputFormat_0.CheckState = CheckState.Checked Then Models = Models + 1
+		If _chkOutputFormat_1.CheckState = CheckState.Checked Then Models = Models + 1
+		If _chkOutputFormat_2.CheckState = CheckState.Checked Then Models = Models + 1
+		If _chkOutputFormat_3.CheckState = CheckState.Checked Then Models = Models + 1
+		If _chkOutputFormat_4.CheckState = CheckState.Checked Then Models = Models + 1
 		write_mins = True
 		
 		StatusBar1.Text = "Processing data in " & InputFileName
 		Me.Refresh()
-		If _chkOutputFormat_0.CheckState = 1 Or _chkOutputFormat_1.CheckState = 1 Or _chkOutputFormat_2.CheckState = 1 Or _chkOutputFormat_3.CheckState = 1 Or _chkOutputFormat_4.CheckState = 1 Then Get_RUSLE_Storm_Data(InputFileName, A_sims)
+		If _chkOutputFormat_0.CheckState = CheckState.Checked Or _chkOutputFormat_1.CheckState = CheckState.Checked Or _chkOutputFormat_2.CheckState = CheckState.Checked Or _chkOutputFormat_3.CheckState = CheckState.Checked Or _chkOutputFormat_4.CheckState = CheckState.Checked Then Get_RUSLE_Storm_Data(InputFileName, A_sims)
 		If DataError Then GoTo Write_Storms_for_Minutes
 		' Each selected model owns 120 / Models units of the bar, and the status text divides by
 		' 1.2 to show a percentage. With two models a share is 60 units, so this 20% step adds 12
@@ -561,7 +561,7 @@ Partial Friend Class frmMain
 		
 		' RUSLE output is written after the missing-day adjustment, so it receives the adjusted
 		' Precip2 and Precip_min.
-		If _chkOutputFormat_0.CheckState = 1 Then Write_RUSLE_Output(A_sims, MaxIntensities, Precip, Runoff, Precip_min, Precip2)
+		If _chkOutputFormat_0.CheckState = CheckState.Checked Then Write_RUSLE_Output(A_sims, MaxIntensities, Precip, Runoff, Precip_min, Precip2)
 		
 		' Missing-day state is cleared once RUSLE output is done, so a later run does not reuse
 		' this list.
@@ -571,7 +571,7 @@ Partial Friend Class frmMain
 		StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 		Me.Refresh()
 		
-		If _chkOutputFormat_1.CheckState = 1 Then
+		If _chkOutputFormat_1.CheckState = CheckState.Checked Then
 			WEPP_Storm_Data(InputFileName, adj_min_array)
 			' The three WEPP steps add 15/30, 10/30 and 5/30 of one model's share, which together
 			' make exactly one share.
@@ -589,19 +589,19 @@ Partial Friend Class frmMain
 			StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 			Me.Refresh()
 		End If
-		If _chkOutputFormat_3.CheckState = 1 Then
+		If _chkOutputFormat_3.CheckState = CheckState.Checked Then
 			SWAT_DailyPrecip(A_sims)
 			ProgressBar1.Value = ProgressBar1.Value + ((10 / 10) * (120 / Models))
 			StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 			Me.Refresh()
 		End If
-		If _chkOutputFormat_4.CheckState = 1 Then
+		If _chkOutputFormat_4.CheckState = CheckState.Checked Then
 			AnnAGNPS_DailyPrecip(A_sims)
 			ProgressBar1.Value = ProgressBar1.Value + ((10 / 10) * (120 / Models))
 			StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 			Me.Refresh()
 		End If
-		If _chkOutputFormat_2.CheckState = 1 Then
+		If _chkOutputFormat_2.CheckState = CheckState.Checked Then
 			'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			ans = Calculate_Intensity(A_sims, 0, "RUSLE")
 			' With OtherOutput 2, no storm analysis is written here. The fixed-interval box is
