@@ -44,8 +44,6 @@ Partial Module Subs
         If Len(sec_str) = 1 Then sec_str = "0" & sec_str
         total_hours = total_hours + Val(sec_str) / (60 * 60)
 
-        time_str = hour_str & ":" & min_str & ":" & sec_str
-
 
         ' Rounds to three decimal places, and CInt rounds halves to even. For example, 13:20:00
         ' becomes 13.333 hours.
@@ -69,22 +67,12 @@ Partial Module Subs
         Dim gstart, gend, start_of_day, temp_date As Date
         Dim j As Integer
         Dim num_days, num_days_orig As Integer
-        Dim MonthDayYear, CurrHour, CurrMinute As Short
-        Dim CurrSecond As Single
 
-        MonthDayYear = Year(startd)
-        CurrHour = Month(startd)
-        CurrMinute = Microsoft.VisualBasic.DateAndTime.Day(startd)
-        CurrSecond = 0
         ' startd and endd are cut to midnight of their own day so that they can be stepped and
         ' compared as whole days.
-        gstart = Date.Parse(Subs.date2string(MonthDayYear, CurrHour, CurrMinute, 0, 0, CurrSecond), mycult)
+        gstart = Date.Parse(Subs.date2string(Year(startd), Month(startd), Microsoft.VisualBasic.DateAndTime.Day(startd), 0, 0, 0), mycult)
 
-        MonthDayYear = Year(endd)
-        CurrHour = Month(endd)
-        CurrMinute = Microsoft.VisualBasic.DateAndTime.Day(endd)
-        CurrSecond = 0
-        gend = Date.Parse(Subs.date2string(MonthDayYear, CurrHour, CurrMinute, 0, 0, CurrSecond), mycult)
+        gend = Date.Parse(Subs.date2string(Year(endd), Month(endd), Microsoft.VisualBasic.DateAndTime.Day(endd), 0, 0, 0), mycult)
 
 
         start_of_day = gend.AddDays(+1)
@@ -141,11 +129,7 @@ Partial Module Subs
                 Exit Do
             Else
                 j = j + 1
-                MonthDayYear = Year(temp_date)
-                CurrHour = Month(temp_date)
-                CurrMinute = Microsoft.VisualBasic.DateAndTime.Day(temp_date)
-                CurrSecond = 0
-                days(j) = Date.Parse(Subs.date2string(MonthDayYear, CurrHour, CurrMinute, 0, 0, CurrSecond), mycult)
+                days(j) = Date.Parse(Subs.date2string(Year(temp_date), Month(temp_date), Microsoft.VisualBasic.DateAndTime.Day(temp_date), 0, 0, 0), mycult)
             End If
 
         Loop

@@ -19,9 +19,9 @@ Partial Friend Class frmMain
 
     Private Sub cmdDelGauge_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDelGauge.Click
 
-        Dim i, fn, fn_tmp, ans As Integer
-        Dim NewGaugeNum As Object
-        Dim GaugeName As Object
+        Dim i, fn, fn_tmp, NewRecNum As Integer
+        Dim DelGaugeNum As Object
+        Dim ans As Object
         Dim DelGaugeName As Object
         Dim FileTypeRec As iniTypes.FileType
         Dim RISTdefaults As iniTypes.RISTDefaults
@@ -34,9 +34,9 @@ Partial Friend Class frmMain
         End If
 
         DelGaugeName = Trim(cboInputFileType.SelectedItem.ToString)
-        GaugeName = VB.MsgBox("Delete " & DelGaugeName & " from gauge collection?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "RIST")
+        ans = VB.MsgBox("Delete " & DelGaugeName & " from gauge collection?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "RIST")
 
-        If GaugeName = MsgBoxResult.Yes Then
+        If ans = MsgBoxResult.Yes Then
 
             ' The temp file is written next to the executable, so that folder must be writable.
             Dim Gauge_file_tmp As String = My.Application.Info.DirectoryPath & "\~tmpgauge.dat"
@@ -48,18 +48,18 @@ Partial Friend Class frmMain
             FileOpen(fn_tmp, Gauge_file_tmp, OpenMode.Random)
 
             ' This is the 1-based record number of the gauge to delete.
-            NewGaugeNum = (cboInputFileType.SelectedIndex + 1)
+            DelGaugeNum = (cboInputFileType.SelectedIndex + 1)
 
-            ans = 0
+            NewRecNum = 0
 
             ' Records are copied to the temp file with consecutive numbers, skipping the selected
             ' one, so no gap is left. With 4 gauges and the second deleted, records 1, 3 and 4 are
             ' written as 1, 2 and 3.
             For i = 1 To NumFileTypes
                 FileGet(fn, FileTypeRec, i)
-                If i <> NewGaugeNum Then
-                    ans = ans + 1
-                    FilePut(fn_tmp, FileTypeRec, ans)
+                If i <> DelGaugeNum Then
+                    NewRecNum = NewRecNum + 1
+                    FilePut(fn_tmp, FileTypeRec, NewRecNum)
                 End If
             Next i
 
@@ -70,7 +70,7 @@ Partial Friend Class frmMain
 
             ' The count must match the rewritten file, because the reload below reads exactly this
             ' many records.
-            NumFileTypes = ans
+            NumFileTypes = NewRecNum
 
             VB.Kill(Gauge_file)
             FileCopy(Gauge_file_tmp, Gauge_file)
@@ -80,7 +80,7 @@ Partial Friend Class frmMain
             fn = FreeFile()
             FileOpen(fn, INIFile, OpenMode.Random)
             FileGet(fn, RISTdefaults, 1)
-            If NewGaugeNum < RISTdefaults.DefFileType Then RISTdefaults.DefFileType = RISTdefaults.DefFileType - 1
+            If DelGaugeNum < RISTdefaults.DefFileType Then RISTdefaults.DefFileType = RISTdefaults.DefFileType - 1
             FilePut(fn, RISTdefaults, 1)
             FileClose(fn)
             DefFileType = RISTdefaults.DefFileType
@@ -407,8 +407,8 @@ Partial Friend Class frmMain
         ans = OpenFileDialog1.ShowDialog
         OpenFileDialog1.Title = ""
 
-        ' A result of 2 is DialogResult.Cancel, so the fields stay unchanged.
-        If ans = 2 Then Exit Sub 'cancel was pressed
+        ' On Cancel the fields stay unchanged.
+        If ans = DialogResult.Cancel Then Exit Sub 'cancel was pressed
 
         On Error GoTo 0
 
@@ -426,14 +426,14 @@ errhand:
 
     Private Sub cmdMakeDefault_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMakeDefault.Click
         Dim fn As Integer
-        Dim GaugeName As Object
+        Dim ans As Object
         Dim NewDefaultGauge As Object
         Dim RISTdefaults As iniTypes.RISTDefaults
 
         NewDefaultGauge = cboInputFileType.GetItemText(cboInputFileType.SelectedItem)
-        GaugeName = VB.MsgBox("Set " & NewDefaultGauge & " as default input gauge?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "RIST")
+        ans = VB.MsgBox("Set " & NewDefaultGauge & " as default input gauge?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "RIST")
 
-        If GaugeName = MsgBoxResult.Yes Then
+        If ans = MsgBoxResult.Yes Then
 
             'open and read the RIST.INI file
             fn = FreeFile()

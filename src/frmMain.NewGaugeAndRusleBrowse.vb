@@ -10,9 +10,6 @@ Imports RIST.GlobalVars
 Partial Friend Class frmMain
     Inherits System.Windows.Forms.Form
 
-#Region "Define Global Objects"
-#End Region
-
 #Region "Launch New Gauge Selected"
     ''' <summary>
     ''' Resets the new-gauge panel to the beginning-column and column-count layout, with defaults
@@ -77,9 +74,9 @@ Partial Friend Class frmMain
         ' raises an out-of-range error.
         cbo_NewG_InputUnits.SelectedIndex = GlobalVars.InputUnits
 
-        txt_NewG_TipVal.Text = CType(GlobalVars.TipVal, String)
+        txt_NewG_TipVal.Text = GlobalVars.TipVal
 
-        txt_NewG_HeaderRec.Text = CType(GlobalVars.HeaderRec, String)
+        txt_NewG_HeaderRec.Text = GlobalVars.HeaderRec
 
         cbo_NewG_ValueType.Items.Clear()
         cbo_NewG_ValueType.Items.Add("Cumulative number of tips")
