@@ -3,7 +3,6 @@ Option Explicit On
 
 Imports Microsoft.VisualBasic
 Imports System
-Imports Microsoft.Win32
 Imports System.IO
 Imports RIST.GlobalVars
 

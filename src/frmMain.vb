@@ -1,9 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports System.Reflection.Assembly
-Imports System.AppDomain
-Imports System.Runtime
-Imports System.Globalization
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Friend Class frmMain
