@@ -14,7 +14,7 @@ Partial Module Subs
         Dim m As Integer, DT As Object, SemiMonth As Object
         Dim N As Integer
         Dim Energy_Sum As Single
-        Dim StormsPerSemiMonth(24) As Integer
+        Dim YearsPerSemiMonth(24) As Integer
         Dim Temp(24, 3) As Single
         Dim Year1 As Integer
         K = GlobalVars.NumStorms
@@ -22,15 +22,15 @@ Partial Module Subs
             If m = 1 Then Year1 = StormData(m).StartYear
             DT = (StormData(m).StartMonth * 2 - 1)
             j = Determine_Month_Half(StormData(m).StartMonth, StormData(m).StartDay, StormData(m).StartYear)
-            ' SemiMonth must land in 1 to 24 to index Temp and StormsPerSemiMonth.
+            ' SemiMonth must land in 1 to 24 to index Temp and YearsPerSemiMonth.
             SemiMonth = DT + j
             N = StormData(m).StartYear - Year1 + 1
-            ' StormsPerSemiMonth holds the highest year number seen in each half-month, not a
-            ' storm count, so the sums below become per-year averages. Example: first storm in
+            ' YearsPerSemiMonth holds the highest year number seen in each half-month, so the
+            ' sums below become per-year averages. Example: first storm in
             ' year Y and the latest storm of a half-month in Y+4 give N = 5, so that half-month's
             ' totals are divided by 5. Year1 comes from storm 1, so storms are expected in date
             ' order.
-            If N > StormsPerSemiMonth(SemiMonth) Then StormsPerSemiMonth(SemiMonth) = N
+            If N > YearsPerSemiMonth(SemiMonth) Then YearsPerSemiMonth(SemiMonth) = N
             '' The following code used only one condition and in the Storm_Threshold
             '' properties.  It was wrong the way it was done cause all conditions
             '' have to be met for it to be true or false.
@@ -56,8 +56,8 @@ Partial Module Subs
         ReDim SemiMonthAverages(24, 6)
         For j = 1 To 3
             For K = 1 To 24
-                If StormsPerSemiMonth(K) > 0 Then
-                    SemiMonthAverages(K, j) = Temp(K, j) / StormsPerSemiMonth(K)
+                If YearsPerSemiMonth(K) > 0 Then
+                    SemiMonthAverages(K, j) = Temp(K, j) / YearsPerSemiMonth(K)
                 Else
                     SemiMonthAverages(K, j) = 0
                 End If

@@ -176,9 +176,9 @@ Skip_To_Next_Storm:
             ' Pads the year to four digits, for example 987 becomes "0987", which keeps the date
             ' at 19 characters under the header.
             If Len(Year_str) < 4 Then
-                For fake_loop As Integer = 1 To 4 - Len(Year_str)
+                For digit As Integer = 1 To 4 - Len(Year_str)
                     Year_str = "0" + Year_str
-                Next fake_loop
+                Next digit
             End If
             If Len(Hour_str) = 1 Then Hour_str = "0" + Hour_str
             If Len(Minute_str) = 1 Then Minute_str = "0" + Minute_str
