@@ -9,11 +9,11 @@ Partial Friend Class frmMain
 	Private Sub cmdProcessData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdProcessData.Click
 		
 		Dim i, j, k, q As Object
-		Dim E30(,) As Single
-		Dim A_sims() As Storm
-		Dim Precip() As Single, Precip2(,) As Single, Runoff() As Single
-		Dim adj_min_array() As Storm
-		Dim Precip_min(,) As Single
+		Dim Tp_Ip(,) As Single
+		Dim StormData() As Storm
+		Dim EI30() As Single, SemiMonthlyAverages(,) As Single, Energy() As Single
+		Dim WEPPStormData() As Storm
+		Dim MonthlyAverages(,) As Single
 		Dim out_filenames(7) As String
 		Dim model_names(7) As String
 		Dim MaxIntensities(,) As DataTypes.MaxIntensity
@@ -365,7 +365,7 @@ Partial Friend Class frmMain
 		
 		StatusBar1.Text = "Processing data in " & InputFileName
 		Me.Refresh()
-		If _chkOutputFormat_0.CheckState = CheckState.Checked Or _chkOutputFormat_1.CheckState = CheckState.Checked Or _chkOutputFormat_2.CheckState = CheckState.Checked Or _chkOutputFormat_3.CheckState = CheckState.Checked Or _chkOutputFormat_4.CheckState = CheckState.Checked Then Get_RUSLE_Storm_Data(InputFileName, A_sims)
+		If _chkOutputFormat_0.CheckState = CheckState.Checked Or _chkOutputFormat_1.CheckState = CheckState.Checked Or _chkOutputFormat_2.CheckState = CheckState.Checked Or _chkOutputFormat_3.CheckState = CheckState.Checked Or _chkOutputFormat_4.CheckState = CheckState.Checked Then Get_RUSLE_Storm_Data(InputFileName, StormData)
 		If DataError Then GoTo Write_Storms_for_Minutes
 		' Each selected model owns 120 / Models units of the bar, and the status text divides by
 		' 1.2 to show a percentage. With two models a share is 60 units, so this 20% step adds 12
@@ -398,7 +398,7 @@ Partial Friend Class frmMain
 		Next 
 		
 		'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-		ans = Calculate_Intensity(A_sims, 5, "RUSLE")
+		ans = Calculate_Intensity(StormData, 5, "RUSLE")
 		For j = 1 To NumStorms
 			'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			MaxIntensities(j, 1).Intensity = ans(j).Intensity
@@ -421,7 +421,7 @@ Partial Friend Class frmMain
 		Me.Refresh()
 		
 		'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-		ans = Calculate_Intensity(A_sims, 10, "RUSLE")
+		ans = Calculate_Intensity(StormData, 10, "RUSLE")
 		For j = 1 To NumStorms
 			'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			MaxIntensities(j, 2).Intensity = ans(j).Intensity
@@ -445,7 +445,7 @@ Partial Friend Class frmMain
 		
 		'Find intensity for 15 minutes...
 		'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-		ans = Calculate_Intensity(A_sims, 15, "RUSLE")
+		ans = Calculate_Intensity(StormData, 15, "RUSLE")
 		For j = 1 To NumStorms
 			'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			MaxIntensities(j, 3).Intensity = ans(j).Intensity
@@ -468,7 +468,7 @@ Partial Friend Class frmMain
 		
 		'Find intensity for 30 minutes...
 		'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-		ans = Calculate_Intensity(A_sims, 30, "RUSLE")
+		ans = Calculate_Intensity(StormData, 30, "RUSLE")
 		For j = 1 To NumStorms
 			'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			MaxIntensities(j, 4).Intensity = ans(j).Intensity
@@ -491,7 +491,7 @@ Partial Friend Class frmMain
 		
 		'Find intensity for 60 minutes...
 		'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-		ans = Calculate_Intensity(A_sims, 60, "RUSLE")
+		ans = Calculate_Intensity(StormData, 60, "RUSLE")
 		For j = 1 To NumStorms
 			'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			MaxIntensities(j, 5).Intensity = ans(j).Intensity
@@ -512,36 +512,36 @@ Partial Friend Class frmMain
 		StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 		Me.Refresh()
 		
-		Calculate_Energy(A_sims, Runoff)
-		ReDim Precip(NumStorms)
+		Calculate_Energy(StormData, Energy)
+		ReDim EI30(NumStorms)
 		For j = 1 To NumStorms
 			If OutputUnits = 0 Then
-				' EI30 is the Calculate_Energy value in Runoff times the peak in column 4, which
+				' EI30 is the storm energy from Calculate_Energy times the peak in column 4, which
 				' is the 30-minute column in this five-column layout. When OutputUnits is 0 the
 				' product is also divided by 100, so 250 and 1.2 give 3.0; otherwise 250 and 1.2
 				' give 300.
-				Precip(j) = Runoff(j) / 100 * MaxIntensities(j, 4).Intensity
+				EI30(j) = Energy(j) / 100 * MaxIntensities(j, 4).Intensity
 			Else
-				Precip(j) = Runoff(j) * MaxIntensities(j, 4).Intensity
+				EI30(j) = Energy(j) * MaxIntensities(j, 4).Intensity
 			End If
 			'Round to 3 decimal places
-			Precip(j) = CLng(Precip(j) * 1000) / 1000
-			' The rounded value is stored on each storm, so later steps that receive A_sims carry
-			' it.
-			A_sims(j).EI_30 = Precip(j)
+			EI30(j) = CLng(EI30(j) * 1000) / 1000
+			' The rounded value is stored on each storm, so later steps that receive StormData
+			' carry it.
+			StormData(j).EI_30 = EI30(j)
 		Next 
 		ProgressBar1.Value = ProgressBar1.Value + ((10 / 100) * (120 / Models))
 		StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 		Me.Refresh()
 		
-		' The adjustment below expects these two calls to return Precip2 with half-month rows 1 to
-		' 24 and Precip_min with monthly rows 1 to 12.
-		Calculate_SemiMonthly_Avgs(A_sims, Runoff, Precip, MaxIntensities, Precip2)
+		' The adjustment below expects these two calls to return SemiMonthlyAverages with
+		' half-month rows 1 to 24 and MonthlyAverages with monthly rows 1 to 12.
+		Calculate_SemiMonthly_Avgs(StormData, Energy, EI30, MaxIntensities, SemiMonthlyAverages)
 		ProgressBar1.Value = ProgressBar1.Value + ((10 / 100) * (120 / Models))
 		StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 		Me.Refresh()
 		
-		Calculate_Monthly_Avgs(Precip2, Precip_min)
+		Calculate_Monthly_Avgs(SemiMonthlyAverages, MonthlyAverages)
 		ProgressBar1.Value = ProgressBar1.Value + ((10 / 100) * (120 / Models))
 		StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 		Me.Refresh()
@@ -550,18 +550,18 @@ Partial Friend Class frmMain
 			For j = 1 To 24
 				' Only column 1 of the 24 half-month rows is scaled, each by its own adjustment
 				' factor. This happens only when missing days were listed.
-				Precip2(j, 1) = Precip2(j, 1) * prec_adj_fac(j)
+				SemiMonthlyAverages(j, 1) = SemiMonthlyAverages(j, 1) * prec_adj_fac(j)
 			Next 
 			For k = 1 To 12
 				' Month k is rebuilt from half-months 2k-1 and 2k, so March comes from rows 5 and
 				' 6. This keeps the monthly column 1 equal to the sum of the adjusted halves.
-				Precip_min(k, 1) = Precip2(k * 2 - 1, 1) + Precip2(k * 2, 1)
+				MonthlyAverages(k, 1) = SemiMonthlyAverages(k * 2 - 1, 1) + SemiMonthlyAverages(k * 2, 1)
 			Next 
 		End If
 		
 		' RUSLE output is written after the missing-day adjustment, so it receives the adjusted
-		' Precip2 and Precip_min.
-		If _chkOutputFormat_0.CheckState = CheckState.Checked Then Write_RUSLE_Output(A_sims, MaxIntensities, Precip, Runoff, Precip_min, Precip2)
+		' SemiMonthlyAverages and MonthlyAverages.
+		If _chkOutputFormat_0.CheckState = CheckState.Checked Then Write_RUSLE_Output(StormData, MaxIntensities, EI30, Energy, MonthlyAverages, SemiMonthlyAverages)
 		
 		' Missing-day state is cleared once RUSLE output is done, so a later run does not reuse
 		' this list.
@@ -572,38 +572,38 @@ Partial Friend Class frmMain
 		Me.Refresh()
 		
 		If _chkOutputFormat_1.CheckState = CheckState.Checked Then
-			WEPP_Storm_Data(InputFileName, adj_min_array)
+			WEPP_Storm_Data(InputFileName, WEPPStormData)
 			' The three WEPP steps add 15/30, 10/30 and 5/30 of one model's share, which together
 			' make exactly one share.
 			ProgressBar1.Value = ProgressBar1.Value + ((15 / 30) * (120 / Models))
 			StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 			Me.Refresh()
 			
-			Calc_WEPP_Tp_Ip(adj_min_array, InputFileName, E30)
+			Calc_WEPP_Tp_Ip(WEPPStormData, InputFileName, Tp_Ip)
 			ProgressBar1.Value = ProgressBar1.Value + ((10 / 30) * (120 / Models))
 			StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 			Me.Refresh()
 			
-			Write_WEPP_Output(adj_min_array, E30)
+			Write_WEPP_Output(WEPPStormData, Tp_Ip)
 			ProgressBar1.Value = ProgressBar1.Value + ((5 / 30) * (120 / Models))
 			StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 			Me.Refresh()
 		End If
 		If _chkOutputFormat_3.CheckState = CheckState.Checked Then
-			SWAT_DailyPrecip(A_sims)
+			SWAT_DailyPrecip(StormData)
 			ProgressBar1.Value = ProgressBar1.Value + ((10 / 10) * (120 / Models))
 			StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 			Me.Refresh()
 		End If
 		If _chkOutputFormat_4.CheckState = CheckState.Checked Then
-			AnnAGNPS_DailyPrecip(A_sims)
+			AnnAGNPS_DailyPrecip(StormData)
 			ProgressBar1.Value = ProgressBar1.Value + ((10 / 10) * (120 / Models))
 			StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 			Me.Refresh()
 		End If
 		If _chkOutputFormat_2.CheckState = CheckState.Checked Then
 			'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-			ans = Calculate_Intensity(A_sims, 0, "RUSLE")
+			ans = Calculate_Intensity(StormData, 0, "RUSLE")
 			' With OtherOutput 2, no storm analysis is written here. The fixed-interval box is
 			' shown and the handler goes on to Finish_Processing.
 			If OtherOutput = 2 Then
@@ -621,7 +621,7 @@ Partial Friend Class frmMain
 				Next 
 				'5 minutes
 				'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-				ans = Calculate_Intensity(A_sims, 5, "RUSLE")
+				ans = Calculate_Intensity(StormData, 5, "RUSLE")
 				For j = 1 To NumStorms
 					'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 					MaxIntensities(j, 1).Intensity = ans(j).Intensity
@@ -648,7 +648,7 @@ Partial Friend Class frmMain
 				
 				'10 minutes
 				'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-				ans = Calculate_Intensity(A_sims, 10, "RUSLE")
+				ans = Calculate_Intensity(StormData, 10, "RUSLE")
 				For j = 1 To NumStorms
 					'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 					MaxIntensities(j, 2).Intensity = ans(j).Intensity
@@ -673,7 +673,7 @@ Partial Friend Class frmMain
 				
 				'Find intensity for 15 minutes...
 				'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-				ans = Calculate_Intensity(A_sims, 15, "RUSLE")
+				ans = Calculate_Intensity(StormData, 15, "RUSLE")
 				For j = 1 To NumStorms
 					'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 					MaxIntensities(j, 3).Intensity = ans(j).Intensity
@@ -698,7 +698,7 @@ Partial Friend Class frmMain
 				
 				'Find intensity for 20 minutes...
 				'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-				ans = Calculate_Intensity(A_sims, 20, "RUSLE")
+				ans = Calculate_Intensity(StormData, 20, "RUSLE")
 				For j = 1 To NumStorms
 					'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 					MaxIntensities(j, 4).Intensity = ans(j).Intensity
@@ -722,7 +722,7 @@ Partial Friend Class frmMain
 				Me.Refresh()
 				
 				'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-				ans = Calculate_Intensity(A_sims, 30, "RUSLE")
+				ans = Calculate_Intensity(StormData, 30, "RUSLE")
 				For j = 1 To NumStorms
 					'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 					MaxIntensities(j, 5).Intensity = ans(j).Intensity
@@ -746,7 +746,7 @@ Partial Friend Class frmMain
 				Me.Refresh()
 				
 				'UPGRADE_WARNING: Couldn't resolve default property of object ans. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-				ans = Calculate_Intensity(A_sims, 60, "RUSLE")
+				ans = Calculate_Intensity(StormData, 60, "RUSLE")
 				For j = 1 To NumStorms
 					'UPGRADE_WARNING: Couldn't resolve default property of object ans(j). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 					MaxIntensities(j, 6).Intensity = ans(j).Intensity
@@ -769,9 +769,9 @@ Partial Friend Class frmMain
 				StatusBar1.Text = FormatNumber(ProgressBar1.Value / 1.2, 0) & "% complete"
 				Me.Refresh()
 				
-				' Runoff is recomputed here from the same storms before the storm analysis is
+				' Energy is recomputed here from the same storms before the storm analysis is
 				' written.
-				Calculate_Energy(A_sims, Runoff)
+				Calculate_Energy(StormData, Energy)
 				'UPGRADE_WARNING: Couldn't resolve default property of object i. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 				i = 10
 				ProgressBar1.Value = ProgressBar1.Value + ((i / 80) * (120 / Models))
@@ -780,7 +780,7 @@ Partial Friend Class frmMain
 				
 				' skip_other is True when only a minute-by-minute file was named, so the storm
 				' analysis is not written in that case.
-				If skip_other = False Then Write_Storm_Analysis(A_sims, MaxIntensities, Runoff)
+				If skip_other = False Then Write_Storm_Analysis(StormData, MaxIntensities, Energy)
 				'UPGRADE_WARNING: Couldn't resolve default property of object i. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 				i = 10
 				ProgressBar1.Value = ProgressBar1.Value + ((i / 80) * (120 / Models))
